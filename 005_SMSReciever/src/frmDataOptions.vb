@@ -1,0 +1,4 @@
+Partial Public Class frmDataOptions
+    Inherits System.Windows.Forms.Form
+
+End Class
