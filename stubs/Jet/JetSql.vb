@@ -14,6 +14,9 @@ Namespace Global.System.Data.OleDb
             For i As Integer = 0 To parts.Length - 1 Step 2
                 Dim part As String = Text.RegularExpressions.Regex.Replace(parts(i), "\bDELETE\s+\*\s+FROM\b", "DELETE FROM", Text.RegularExpressions.RegexOptions.IgnoreCase)
                 part = Text.RegularExpressions.Regex.Replace(Text.RegularExpressions.Regex.Replace(part, "\[([^\]]*)\]", """$1"""), "@\w+", "?")
+                ' Jet's + joins text: a + beside a string literal becomes SQLite's ||.
+                If i > 0 Then part = Text.RegularExpressions.Regex.Replace(part, "^\s*\+", " ||")
+                If i < parts.Length - 1 Then part = Text.RegularExpressions.Regex.Replace(part, "\+\s*$", "|| ")
                 Dim names() As String = Text.RegularExpressions.Regex.Split(part, "(""[^""]*"")")
                 For j As Integer = 0 To names.Length - 1 Step 2
                     names(j) = Text.RegularExpressions.Regex.Replace(names(j), "(?<!\w)(index|Group(?!\s+BY\b))(?!\w)", """$1""", Text.RegularExpressions.RegexOptions.IgnoreCase)

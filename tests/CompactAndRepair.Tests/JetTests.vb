@@ -40,7 +40,7 @@ Public Class JetTests
         Assert.Equal(New Object() {"0456", "Bob", DBNull.Value, False, False, "b@x", 0L}, t.Rows(1).ItemArray)
         Assert.Equal(GetType(Boolean), t.Columns(3).DataType)
         Assert.Equal("0123", Fill("SELECT TelNo FROM tblSMSTelNo WHERE SMS2Meny = True").Rows(0)(0))
-        Assert.Equal(" 7", New OleDbCommand("SELECT STR(Credits) FROM tblSMSTelNo WHERE Name LIKE '%nn'", Conn).ExecuteScalar())
+        Assert.Equal("Ann- 7", New OleDbCommand("SELECT Name + '-' + STR(Credits) FROM tblSMSTelNo WHERE Name LIKE '%nn'", Conn).ExecuteScalar())
         Run("INSERT INTO tblPresetSMS (Message) VALUES (?)", "Hi")
         Run("INSERT INTO tblPresetSMS (Message) VALUES (?)", "Bye")
         Dim ids As DataTable = Fill("SELECT ID, Message FROM tblPresetSMS ORDER BY ID")
