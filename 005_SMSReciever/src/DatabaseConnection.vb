@@ -6,6 +6,15 @@ Imports Microsoft.Win32
 ''' </summary>
 Public Class DatabaseConnection
 
+	''' <summary>
+	''' The values of Type: 0 is the internal database (Database.mdb, as 002's DatabaseType.Intern),
+	''' 1 an external one that the Database Connection Wizard set up.
+	''' </summary>
+	Public Enum Database As Integer
+		Access = 0
+		Extern = 1
+	End Enum
+
 #Region "CLASS VARIABLES"
 	Private m_Path As String
 	Private m_ConnectionString As String
@@ -229,3 +238,21 @@ Public Class DatabaseConnection
 	End Sub
 
 End Class
+
+''' <summary>
+''' DatabaseConnection.Type as the receive/send lookup (SMSSendData) names it.
+''' </summary>
+Public Enum ReceiveDatabaseConnectionType As Integer
+	MSAccess = DatabaseConnection.Database.Access
+	Extern = DatabaseConnection.Database.Extern
+End Enum
+
+''' <summary>
+''' DatabaseConnection.Type as import and export name it. Receive/send pairs are exported and
+''' imported, as text or XML, only into the internal database's tblSMSRS.
+''' </summary>
+Public Enum ConnectionType As Integer
+	Access = DatabaseConnection.Database.Access
+	dbTextFiles = DatabaseConnection.Database.Access
+	Extern = DatabaseConnection.Database.Extern
+End Enum

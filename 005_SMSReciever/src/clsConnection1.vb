@@ -19,6 +19,10 @@ Public Class clsConnection1
         Bluetooth
         DKU5
         Internet
+        ' The names the form's mode handlers use: the POP3 mailbox (index 5) and the default phone
+        ' cable mode.
+        Comaapi32 = Internet
+        MscomLib = DAU9P
     End Enum
 
     ''' <summary>

@@ -70,7 +70,7 @@ Partial Public Class frmAbout
 
     End Sub
 
-    Private Sub LinklblPriroRio_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinklblPriroRio_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinklblPriroRio.LinkClicked
         'Launches the homepage shown in the link in a browser window
         System.Diagnostics.Process.Start("http://" & Me.LinklblPriroRio.Text)
 
@@ -130,7 +130,7 @@ Partial Public Class frmAbout
         objMapiSession.SignOff()
     End Sub
 
-    Private Sub LinklblSendMail_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinklblSendMail_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinklblSendMail.LinkClicked
         System.Diagnostics.Process.Start("mailto:" & LinklblSendMail.Text)
     End Sub
 End Class

@@ -456,6 +456,7 @@ Partial Class frmAdminCtrl
 		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
 		Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
 		Me.ImeMode = CType(resources.GetObject("$this.ImeMode"), System.Windows.Forms.ImeMode)
+		Me.KeyPreview = True
 		Me.Location = CType(resources.GetObject("$this.Location"), System.Drawing.Point)
 		Me.MaximizeBox = False
 		Me.MaximumSize = CType(resources.GetObject("$this.MaximumSize"), System.Drawing.Size)

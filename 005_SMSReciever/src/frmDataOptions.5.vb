@@ -19,6 +19,7 @@ Partial Public Class frmDataOptions
         ReadConn1PhoneAutoDelete()
         ReadConn1PhoneWaitTime()
         ReadConn1PhoneTimerCheck()
+        ReadConn1PhoneParkingTimer()
         ReadConn1MailTimerCheck()
         ReadConn2PhoneAutoDelete()
         ReadConn2PhoneWaitTime()
@@ -55,6 +56,7 @@ Partial Public Class frmDataOptions
         WritteConn1PhoneAutoDelete()
         WritteConn1PhoneWaitTime()
         WritteConn1PhoneTimerCheck()
+        WritteConn1PhoneParkingTimer()
         WritteConn1MailTimerCheck()
 
         WritteConn2PhoneAutoDelete()
@@ -108,8 +110,8 @@ Partial Public Class frmDataOptions
 
         regKey.SetValue("Data Not found", txtDataNotFound.Text)
         regKey.SetValue("Authorization failure", txtAuthorizationFailure.Text)
-        regKey.SetValue("No credits left", txtNoCreditsLeft.Text)
-        regKey.SetValue("User not registered", txtUserNotRegistered.Text)
+        regKey.SetValue("No credits left!", txtNoCreditsLeft.Text)
+        regKey.SetValue("User not registered!", txtUserNotRegistered.Text)
     End Sub
     Private Sub ReadRegStandardInfoSMS()
         Dim regKey1 As RegistryKey = Registry.LocalMachine
@@ -144,7 +146,7 @@ Partial Public Class frmDataOptions
 
         Try
             regKey3 = regKey3.OpenSubKey("Software\PriroRio\SchoolSMS\Options\InfoSMS")
-            Dim strncl As Object = regKey3.GetValue("No credits left")
+            Dim strncl As Object = regKey3.GetValue("No credits left!")
             If strncl <> "" Then
                 txtNoCreditsLeft.Text = strncl
             Else
@@ -156,7 +158,7 @@ Partial Public Class frmDataOptions
 
         Try
             regKey4 = regKey4.OpenSubKey("Software\PriroRio\SchoolSMS\Options\InfoSMS")
-            Dim strunr As Object = regKey4.GetValue("User not registered")
+            Dim strunr As Object = regKey4.GetValue("User not registered!")
             If strunr <> "" Then
                 txtUserNotRegistered.Text = strunr
             Else

@@ -82,7 +82,7 @@ Partial Public Class frmDataPN
             regKey1 = regKey1.OpenSubKey("Software\PriroRio\SchoolSMS\Database\Import")
             Dim regTestString As Object = regKey1.GetValue("Password")
             If regTestString <> "" Then
-                strExtDataPass = CStr(regTestString)
+                strExtDataPass = PrivateKey.Decrypt(CStr(regTestString))
             Else : strExtDataPass = ""
             End If
         Catch
@@ -384,7 +384,7 @@ Partial Public Class frmDataPN
     End Sub
 
     Private Sub FilterData()
-        Dim strCmdStr As String = "SELECT tblSMSTelNo.TelNo, tblSMSTelNo.Name, tblSMSTelNo.Email, tblSMSTelNoGroup.[Group], tblSMSTelNo.Authorized, tblSMSTelNo.SMS2Meny, tblSMSTelNo.Credits " & _
+        Dim strCmdStr As String = "SELECT tblSMSTelNo.TelNo, tblSMSTelNo.Name, tblSMSTelNoGroup.[Group], tblSMSTelNo.Authorized, tblSMSTelNo.SMS2Meny, tblSMSTelNo.Email, tblSMSTelNo.Credits " & _
                                  "FROM (tblSMSTelNo LEFT OUTER JOIN tblSMSTelNoGroup ON tblSMSTelNo.[Group] = tblSMSTelNoGroup.[index])"
         ' OLE DB ignores parameter names and binds each ? by position. Parameters must be added in
         ' the same order as their placeholders appear in strCmdStr, so the phone value always

@@ -67,7 +67,7 @@ Partial Public Class frmDataRS
             objRegPassword = objRegPassword.OpenSubKey("Software\PriroRio\SchoolSMS\Database\Import")
             Dim o As Object = objRegPassword.GetValue("Password")
             If o <> "" Then
-                strExtDataPass = CStr(o)
+                strExtDataPass = PrivateKey.Decrypt(CStr(o))
             Else
                 strExtDataPass = ""
             End If

@@ -507,9 +507,9 @@ Public Class frmDataSMS
 			strXMLlang = "en" 'Set to default language: English
 		End Try
 
-		' Only en, sr-SP-Latn and ar are mapped to chart classes.
+		' Only en, sr-SP-Latn and ar are mapped to chart classes; no Language value means English.
 		Select Case strXMLlang
-			Case "en"
+			Case "en", ""
 				reportDoc = New SMS_Charts
 				reportDoc.Close()
 			Case "sr-SP-Latn"

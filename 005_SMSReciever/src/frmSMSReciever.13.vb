@@ -8,7 +8,6 @@ Imports System.Threading
 Partial Public Class frmSMSReciever
     Inherits System.Windows.Forms.Form
 
-    Private WithEvents Mobile1 As Oxygen.Mobile
 
 #Region "Windows Form Designer generated code "
 
@@ -329,6 +328,9 @@ Partial Public Class frmSMSReciever
 
                             'show all sms from phone memory
                             If SMS.ReadSmsPhoneMemory Then
+                                ' Reading and answering need the connection open with its settings taken.
+                                WritteConnection1Values()
+                                Connection1.Connected = True
                                 ReadSmsPhoneMemory()
                             End If
                         Else

@@ -66,7 +66,7 @@ Partial Public Class frmSMSReciever
                         Mobile2.SMSCenterNumber = SMS.SCAddress
                         ReadInfo2()
                         LinklblReadInfo2.Enabled = True
-                        tServer2.Interval = Connection2.Phone_TimerCheck
+                        tServer2.Interval = Connection2.Phone_TimerCheck * 1000
                         tServer2.Start()
                         ProgressBar1.Value = 75
                         bOpened = True
@@ -432,15 +432,16 @@ Partial Public Class frmSMSReciever
             End If 'End Connection2.Connected 
 
         Catch
-            ' An exception anywhere above queues the message for retry and leaves. On this path
+            ' An exception anywhere above parks the message (when parking is on) and leaves. On this path
             ' the failed counter, the red monitor row and UpdateSMSdata are all skipped.
             Dim Notsent As New NotSentSMS
             Notsent.Time = Date.Now.ToOADate
             Notsent.Text = SMS.SmsText
             Notsent.PhoneNumber = SMS.SmsOtherEndAddress
-            Notsent.TextType = SMS.TextType
+            Notsent.TextType = clsSMS.SMSTextType.OriginalText
 
-            NotSentSmsArray.Add(Notsent)
+            If SMS.Parking Then NotSentSmsArray.Add(Notsent)
+            sbpParked.Text = NotSentSmsArray.Count
 
             ErrorLogger("frmSMSReceiver_SendSMS", Err())
             boolInfoReceived = False
@@ -493,7 +494,8 @@ Partial Public Class frmSMSReciever
             Notsent.Text = SMS.SmsText
             Notsent.PhoneNumber = SMS.SmsOtherEndAddress
 
-            NotSentSmsArray.Add(Notsent)
+            If SMS.Parking Then NotSentSmsArray.Add(Notsent)
+            sbpParked.Text = NotSentSmsArray.Count
 
 
             lvwAppMessages.Items.Insert(0, Date.Now).SubItems.Add(LocRM.GetString("strSendingMsgFailed"))

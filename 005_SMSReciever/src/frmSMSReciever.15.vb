@@ -343,6 +343,7 @@ Partial Public Class frmSMSReciever
                     ' The numbers are joined into one address with commas, for example
                     ' "111,222,333". One send then covers every recipient. The count is passed
                     ' first and 1 as the total.
+                    SMS.SmsOtherEndAddress = ""
                     For varCounter As Integer = 0 To (MaxNumber - 1)
                         If SMS.SmsOtherEndAddress.Length > 0 Then
                             SMS.SmsOtherEndAddress = SMS.SmsOtherEndAddress & "," & dsSMS2Meny.Tables(0).Rows(varCounter).Item(0)
@@ -364,6 +365,7 @@ Partial Public Class frmSMSReciever
                 'Join emails to one string and send one Email
                 If (Connection2.Connected = True And Connection2.ConnWorkAs = clsConnection2.SMSConnWorkAs.SenderEmail) Then
                     ' Item(1) is the Email column. Addresses are joined with "; ".
+                    SMS.SmsOtherEndAddress = ""
                     For varCounter As Integer = 0 To (MaxNumber - 1)
                         If SMS.SmsOtherEndAddress.Length > 0 Then
                             SMS.SmsOtherEndAddress = SMS.SmsOtherEndAddress & "; " & dsSMS2Meny.Tables(0).Rows(varCounter).Item(1)
@@ -667,8 +669,6 @@ Partial Public Class frmSMSReciever
     Private Sub ReadSmsPhoneMemory()
         Dim varCounter As Short
         Dim arrSMSlocations() As String
-        Dim SMS2Write As NotSentSMS
-        Dim ReturnText As String
         Dim Send As ListViewItem
         Dim SubSend As ListViewItem.ListViewSubItem
 
@@ -691,26 +691,10 @@ Partial Public Class frmSMSReciever
                 If Mobile1.ReadSMSMessage(CType(arrSMSlocations(varCounter), Integer)) Then
                     If Mobile1.MSGType = 0 Then
                         'Only read unread messages
-                        If SMS.Parking = True Then
-                            SMS2Write.PhoneNumber = Mobile1.MSGPhoneNumber
-                            SMS2Write.Text = Mobile1.MSGText
-                            SMS2Write.TextType = SmsTextType.DataText
-                            NotSentSmsArray.Add(SMS2Write)
-                            'Show statusbar text
-                            sbpParked.Text = CType(NotSentSmsArray.Count, String)
-                            Mobile1.DeleteSMSMessage(CType(arrSMSlocations(varCounter), Integer))
-                        Else
-                            SMS.SmsOtherEndAddress = Mobile1.MSGPhoneNumber
-                            SMS.SmsText = Mobile1.MSGText
-                            'Only one set of sms data
-                            ReturnText = SMSSendData(SMS.SmsOtherEndAddress, SMS.SmsText)
-                            SMS.SmsText = ReturnText
-                            SMS.TextType = clsSMS.SMSTextType.DataText
-
-                            Mobile1.DeleteSMSMessage(CType(arrSMSlocations(varCounter), Integer))
-                            'Send Sms_Text data / SmsOtherEndAddress is destination 
-                            SendSMS(1, 1)
-                        End If
+                        ' Handled as tServer handles a new message: logged, counted, a command carried
+                        ' out, or answered (or parked) as the settings say.
+                        ReceiveSMS(Mobile1.MSGPhoneNumber, Mobile1.MSGText)
+                        Mobile1.DeleteSMSMessage(CType(arrSMSlocations(varCounter), Integer))
                     End If
                 End If
             Next

@@ -270,7 +270,7 @@ Partial Public Class frmSMSReciever
         Dim PresetSMS As New frmPresetSMS()
         PresetSMS.ShowDialog()
         Dim presetResult As System.Windows.Forms.DialogResult = PresetSMS.DialogResult
-        txtTekst.Text = PresetSMS.txtMsg.Text
+        If presetResult = DialogResult.OK Then txtTekst.Text = PresetSMS.txtMsg.Text
     End Sub
 #End Region
 
@@ -642,6 +642,7 @@ Partial Public Class frmSMSReciever
 
         'Check Admin, User and SMS Timed
         tSmsTimer.Stop()
+        tInetConn.Stop()
 
         'Close the com ports
         Mobile1.Close()

@@ -24,15 +24,11 @@ Partial Public Class frmSMSReciever
         Dim CreditsFailure As String
         Dim UserNotRegistered As String
     End Structure
-    Public Enum SmsTextType As Byte
-        OriginalText = 0
-        DataText = 1
-    End Enum
     Private Structure NotSentSMS
         Dim Time As Double
         Dim Text As String
         Dim PhoneNumber As String
-        Dim TextType As SmsTextType
+        Dim TextType As clsSMS.SMSTextType
     End Structure
 
 #End Region

@@ -375,8 +375,8 @@ Public Class frmSend2Many
                             End If
                     End Select
                 End If
-                If chkAuthorized.Checked = True Then
-                    myDataSet.Tables(0).Rows(intMyCounter).Item(3) = rbSelect.Checked
+                If chkAuthorized.Checked = True And CBool(myDataSet.Tables(0).Rows(intMyCounter).Item(3)) Then
+                    lvwSMSPN.Items.Item(intMyCounter).Checked = rbSelect.Checked
                 End If
             Next
         Catch

@@ -271,7 +271,7 @@ Public Class frmTimer
                     cmdDeleteRecord = New OleDb.OleDbCommand("DELETE FROM tblSMSTimer  WHERE (CDbl([DateTime]) = ?) AND (PhoneNumber = ?) AND (SmsText = ?)", sqlConn)
                     ' OLE DB binds "?" markers by position and ignores parameter names, so these
                     ' three must stay in the same order as the markers.
-                    cmdDeleteRecord.Parameters.AddWithValue("@DateTime", CStr(Me.dtpDateTime.Value.ToOADate))
+                    cmdDeleteRecord.Parameters.AddWithValue("@DateTime", Me.dtpDateTime.Value.ToOADate)
                     cmdDeleteRecord.Parameters.AddWithValue("@PhoneNumber", Me.txtPhoneNumber.Text)
                     cmdDeleteRecord.Parameters.AddWithValue("@SmsText", Me.txtSmsText.Text)
                     cmdDeleteRecord.CommandType = CommandType.Text
