@@ -94,14 +94,14 @@ Namespace Global.System.Data.OleDb
             Return value.ToString("yyyy-MM-dd HH:mm:ss.FFF", Globalization.CultureInfo.InvariantCulture).TrimEnd("."c)
         End Function
 
-        ' A value as a Date: a kept date, a number (OLE Automation date), or text in the current culture (or
-        ' dd.MM.yyyy, as School SMS writes its dates into text columns).
+        ' A value as a Date: a kept date, a number (OLE Automation date), or text in dd.MM.yyyy (as School SMS
+        ' writes its dates into text columns) or else in the current culture.
         Private Shared Function ToDate(ByVal value As Object) As Date
             Dim result As Date
             If TypeOf value Is String Then
                 If Date.TryParseExact(CStr(value), DateForms, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, result) Then Return result
-                If IsDate(value) Then Return CDate(value)
-                Return Date.ParseExact(CStr(value), New String() {"dd.MM.yyyy HH:mm:ss", "dd.MM.yyyy"}, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None)
+                If Date.TryParseExact(CStr(value), New String() {"dd.MM.yyyy HH:mm:ss", "dd.MM.yyyy"}, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, result) Then Return result
+                Return CDate(value)
             End If
             Return Date.FromOADate(CDbl(value))
         End Function

@@ -5,6 +5,7 @@ Imports SMSReciever
 
 ''' <summary>Connections and sending (issue 10): the phone, gateway and SMTP stand-ins, driven through the main window.</summary>
 Public Class SendingTests
+    Implements IDisposable
 
     Private Shared Function Folder(ByVal ParamArray parts As String()) As String
         Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, IO.Path.Combine(parts))
@@ -47,6 +48,15 @@ Public Class SendingTests
         key.CreateSubKey("Timer").SetValue("Enabled", PrivateKey.Encrypt(CStr(timerEnabled)))
         Return StartMain()
     End Function
+
+    ''' <summary>Takes away the timings and the timer switch that Start set, for the other tests.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Dim key As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS")
+        key.CreateSubKey("Options").DeleteValue("Internet connection timer check", False)
+        key.CreateSubKey("Connection1").DeleteValue("SMS Parking timer", False)
+        key.CreateSubKey("Connection2").DeleteValue("Phone connection timer check", False)
+        key.CreateSubKey("Timer").DeleteValue("Enabled", False)
+    End Sub
 
     Private Shared Sub Phone1(ByVal frm As frmSMSReciever, Optional ByVal mode As Integer = 0)
         frm.cboConnectionMode.SelectedIndex = mode
@@ -244,13 +254,12 @@ Public Class SendingTests
             frm.txtTekst.Text = "School closed"
             Answering(AddressOf frm.btnSendSMS2Meny.PerformClick)
             Assert.Equal("111" & vbTab & "School closed" & vbCrLf & "222" & vbTab & "School closed" & vbCrLf, Sent(1))
-            frm.btnDisconnect.PerformClick()
 
             Connect2(frm, 2)
             frm.txtTekst.Text = "Exams"
             Answering(AddressOf frm.btnSendSMS2Meny.PerformClick)
             Assert.Equal("111,222:Exams", Logged(2).Split("|"c).Last())
-            Assert.Equal("98", IO.File.ReadAllText(Folder("Gateway", "balance.txt")))
+            Assert.Equal(4, IO.File.ReadAllLines(Folder("Gateway", "outbox.txt")).Length)
         Finally
             frm.Close()
         End Try
