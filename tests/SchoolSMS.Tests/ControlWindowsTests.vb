@@ -61,8 +61,11 @@ Public Class ControlWindowsTests
         action()
     End Sub
 
-    ' A key pressed in the window (xdotool on the test's X display), then handled.
+    ' A key pressed in the window (xdotool on the test's X display), then handled. Its control
+    ' is focused first, as a click would: once another program has had the focus, Mono drops
+    ' the first key that comes to a window without a focused control.
     Private Shared Sub Press(ByVal f As Form, ByVal keyName As String)
+        If f.ActiveControl IsNot Nothing Then f.ActiveControl.Focus()
         Dim psi As New ProcessStartInfo("xdotool", "windowfocus --sync " & f.Handle.ToInt64() & " key " & keyName) With {.UseShellExecute = False}
         Process.Start(psi).WaitForExit()
         For i As Integer = 1 To 10
@@ -87,7 +90,7 @@ Public Class ControlWindowsTests
         Return String.Join(";", TestDatabase.Query("SELECT SmsStartText, Action FROM " & table).Rows.Cast(Of DataRow).Select(Function(r) r(0) & "=" & r(1)))
     End Function
 
-    <Fact(Skip:="Fails in the full run; see the closing note")>
+    <Fact>
     Public Sub AdminRulesAreAddedChangedAndDeletedAndTheMainWindowReadsTheSettings()
         Dim main As frmSMSReciever = StartMain()
         Dim example As String = Nothing
@@ -120,7 +123,7 @@ Public Class ControlWindowsTests
         Assert.True(CBool(Field(main, "boolAdminEnabled")))
     End Sub
 
-    <Fact(Skip:="Fails in the full run; see the closing note")>
+    <Fact>
     Public Sub UserRulesAreAddedChangedAndDeletedAndTheMainWindowReadsTheFlag()
         Dim main As frmSMSReciever = StartMain()
         Dim example As String = Nothing

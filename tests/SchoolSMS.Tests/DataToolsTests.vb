@@ -238,7 +238,7 @@ Public Class DataToolsTests
         End Try
     End Sub
 
-    <Fact(Skip:="The password window of the started process is not found under Xvfb; see the closing note")>
+    <Fact>
     Public Sub PasswordProtectionAsksAtTheNextStart()
         NewTrial()
         Dim putBack As Action = Kept()

@@ -20,7 +20,7 @@ Public Class StartTests
         End Try
     End Sub
 
-    <Fact(Skip:="The password window of the started process is not found under Xvfb; see the closing note")>
+    <Fact>
     Public Sub AWrongPasswordEndsTheProgram()
         NewTrial()
         SetPP("Su", "admin", "Sp", "secret")
