@@ -367,6 +367,7 @@ Partial Public Class frmSMSReciever
                             boolPhoneConnected = False
                         Else
                             'pop3 mail
+                            WritteConnection1MailValues()
                             With eMailReceive
                                 .Host = Connection1.MailPop3Server
                                 .Port = Connection1.MailPop3Port
@@ -383,7 +384,6 @@ Partial Public Class frmSMSReciever
 
                             pboConn.Image = ImageList1.Images.Item(0)
                             panMail1.Enabled = False
-                            WritteConnection1MailValues()
                             boolPhoneConnected = True
                             ProgressBar1.Value = 75
                         End If

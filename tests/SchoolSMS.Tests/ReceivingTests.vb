@@ -167,12 +167,13 @@ Public Class ReceivingTests
                                                                        Return If(inData, "354 go on", If(line.StartsWith("QUIT"), "221 bye", "250 OK"))
                                                                    End Function)
         Try
-            SetValues("MailInfo\Pop3Server", "127.0.0.25", "MailInfo\Pop3Port", 1110, "MailInfo\Pop3UserName", "school", "MailInfo\Pop3Password", PrivateKey.Encrypt("secret"),
+            SetValues("MailInfo\Pop3Server", "127.0.0.25", "MailInfo\Pop3Port", 1, "MailInfo\Pop3UserName", "school", "MailInfo\Pop3Password", PrivateKey.Encrypt("secret"),
                       "MailInfo\ConnName", "dial-up", "MailInfo\SmtpServer", "127.0.0.25", "MailInfo\Subject", "School SMS", "MailInfo\From", "sms@school.test")
             frm = StartMain()
             frm.cboConnectionMode2.SelectedIndex = 6
             frm.btnConnect2.PerformClick()
             frm.cboConnectionMode.SelectedIndex = 5
+            frm.txtPop3ServerPort.Text = "1110"
             frm.btnConnect.PerformClick()
             Pump(Function() mailbox.Count = 0)
             Assert.Empty(mailbox)
