@@ -33,7 +33,7 @@ Public Class ControlWindowsTests
     Private Sub Clock_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Clock.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.Visible AndAlso f.GetType().Name = "MessageBoxForm" AndAlso Answers.Count > 0 Then
-                Boxes.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                Boxes.Add(CStr(Field(f, "msgbox_text")))
                 f.DialogResult = Answers.Dequeue()
             End If
         Next
@@ -66,21 +66,12 @@ Public Class ControlWindowsTests
     ' the first key that comes to a window without a focused control.
     Private Shared Sub Press(ByVal f As Form, ByVal keyName As String)
         If f.ActiveControl IsNot Nothing Then f.ActiveControl.Focus()
-        Dim psi As New ProcessStartInfo("xdotool", "windowfocus --sync " & f.Handle.ToInt64() & " key " & keyName) With {.UseShellExecute = False}
-        Process.Start(psi).WaitForExit()
+        Xdo("windowfocus", "--sync", CStr(f.Handle.ToInt64()), "key", keyName)
         For i As Integer = 1 To 10
             Threading.Thread.Sleep(20)
             Application.DoEvents()
         Next
     End Sub
-
-    Private Shared Sub ClickLink(ByVal link As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
-    End Sub
-
-    Private Shared Function Field(ByVal main As frmSMSReciever, ByVal name As String) As Object
-        Return GetType(frmSMSReciever).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(main)
-    End Function
 
     Private Shared Function Reg(ByVal subKey As String, ByVal name As String) As String
         Return CStr(Registry.LocalMachine.OpenSubKey(Key & subKey).GetValue(name))

@@ -1,6 +1,5 @@
 Imports System.Drawing
 Imports System.IO
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports Microsoft.Win32
 Imports Xunit
@@ -58,30 +57,6 @@ Public Class DataToolsTests
             act()
         End Using
     End Sub
-
-    Private Shared Sub ClickLink(ByVal link As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
-    End Sub
-
-    ''' <summary>Waits for the shown window of that title (a window, not one of its controls).</summary>
-    Private Shared Function Window(ByVal title As String) As String
-        Return Xdo("search", "--sync", "--onlyvisible", "--maxdepth", "1", "--name", title)
-    End Function
-
-    Private Shared Sub Press(ByVal title As String, ParamArray keys As String())
-        Xdo("windowfocus", "--sync", Window(title))
-        For Each k As String In keys
-            Xdo("key", k)
-        Next
-    End Sub
-
-    Private Shared Function Xdo(ParamArray args As String()) As String
-        Dim psi As New ProcessStartInfo("xdotool", String.Join(" ", args.Select(Function(a) """" & a & """"))) With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        Using p As Process = Process.Start(psi)
-            If Not p.WaitForExit(30000) Then p.Kill() : Throw New TimeoutException("xdotool " & String.Join(" ", args))
-            Return p.StandardOutput.ReadToEnd().Trim().Split(ChrW(10))(0)
-        End Using
-    End Function
 
 #Region " Import/Export "
 
@@ -203,10 +178,9 @@ Public Class DataToolsTests
             Assert.Equal({"GBP", "0.25"}, {credits.lblCurrency1.Text, credits.lblCreditCost.Text})
             credits.Close()
             Dim main As frmSMSReciever = StartMain()
-            Dim field As Func(Of String, Object) = Function(name) GetType(frmSMSReciever).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(main)
-            Dim texts As Object = field("sMsgInfoText")
+            Dim texts As Object = Field(main, "sMsgInfoText")
             Assert.Equal({"nf", "af", "ncl", "unr"}, {"DataNotFound", "AuthorizationFailure", "CreditsFailure", "UserNotRegistered"}.Select(Function(n) texts.GetType().GetField(n).GetValue(texts)))
-            Assert.Equal({True, False}, {field("boolMoveToTray"), field("boolPasswordProtected")})
+            Assert.Equal({True, False}, {Field(main, "boolMoveToTray"), Field(main, "boolPasswordProtected")})
             main.Close()
 
             opt = Open(Of frmDataOptions)()
@@ -355,13 +329,13 @@ Public Class DataToolsTests
         psi.EnvironmentVariables("MONO_PATH") = bin
         Using p As Process = Process.Start(psi)
             Try
-                Press("^School SMS$", "F6")
+                Answer("^School SMS$", "F6")
                 Dim win As String = Window("^Options$")
                 For Each tool As KeyValuePair(Of String, String()) In tools
                     For Each spot As String() In {tab, tool.Value}
                         Xdo("sleep", "1", "mousemove", "--window", win, spot(0), spot(1), "click", "1")
                     Next
-                    Press("^" & SchoolSms.Text("strDatabaseInfo") & "$", "Return")
+                    Answer("^" & SchoolSms.Text("strDatabaseInfo") & "$", "Return")
                     Window("^" & tool.Key)
                     Process.Start("pkill", "-P " & p.Id).WaitForExit()
                 Next

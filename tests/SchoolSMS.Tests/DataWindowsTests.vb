@@ -36,7 +36,7 @@ Public Class DataWindowsTests
         Dim frm As Form = field.FindForm()
         field.Focus()
         Application.DoEvents()
-        Process.Start("xdotool", "search --sync --onlyvisible --name ""^" & frm.Text & "$"" windowfocus --sync key " & key).WaitForExit(20000)
+        Xdo("search", "--sync", "--onlyvisible", "--name", "^" & frm.Text & "$", "windowfocus", "--sync", "key", key)
         Yes(Sub()
                 Dim stopAt As Date = Now.AddMilliseconds(500)
                 While Now < stopAt
@@ -289,14 +289,14 @@ Public Class DataWindowsTests
         key.SetValue("ExtPNConnectionString", "SELECT TelNo,Name,Email,[Group],Authorized,SMS2Meny,Credits FROM tblSMSTelNo")
         Dim pn As New frmDataPN
         pn.Show()
-        Assert.Equal("pupils", GetType(frmDataPN).GetField("strExtDataPass", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(pn))
+        Assert.Equal("pupils", Field(pn, "strExtDataPass"))
         TestDatabase.Execute("DELETE FROM tblSMSTelNo")
         pn.btnReSync.PerformClick()
         Assert.Equal("111,Ann,4", Rows("SELECT TelNo,Name,Credits FROM tblSMSTelNo"))
         pn.Close()
         Dim rs As New frmDataRS
         rs.Show()
-        Assert.Equal("pupils", GetType(frmDataRS).GetField("strExtDataPass", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(rs))
+        Assert.Equal("pupils", Field(rs, "strExtDataPass"))
         rs.cboPhoneNo.SelectedIndex = 0
         rs.btnReSync.PerformClick()
         Assert.Equal("MARKS,5, 4", Rows("SELECT SMSRecieve,SMSSend FROM tblSMSRS"))

@@ -136,8 +136,7 @@ Public Class ReceivingTests
         Connect("Options\ReadSmsPhoneMemory", True, "Connection1\Phone connection timer check", 600000)
         Assert.Equal("+111 Grade A", Sent())
         Inbox("+222", "CODE12")
-        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(
-            frm.LinklblReReadPhoneSms, {New LinkLabelLinkClickedEventArgs(frm.LinklblReReadPhoneSms.Links(0))})
+        ClickLink(frm.LinklblReReadPhoneSms)
         Assert.Equal("+111 Grade A|+222 Grade B", Sent())
         Assert.Equal("2", frm.sbpReceived.Text)
     End Sub

@@ -47,6 +47,16 @@ Public Module SchoolSms
         Return frm
     End Function
 
+    ''' <summary>A private field of the object (the windows keep their state in them).</summary>
+    Public Function Field(ByVal owner As Object, ByVal name As String) As Object
+        Return owner.GetType().GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(owner)
+    End Function
+
+    ''' <summary>A click on the link, as LinkLabel raises it.</summary>
+    Public Sub ClickLink(ByVal link As Windows.Forms.LinkLabel)
+        GetType(Windows.Forms.LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New Windows.Forms.LinkLabelLinkClickedEventArgs(link.Links(0))})
+    End Sub
+
     ''' <summary>School SMS as its own process, for the paths that end the program.</summary>
     Public Function StartProgram() As Process
         Dim psi As New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "School SMS.exe") & """")
@@ -57,20 +67,25 @@ Public Module SchoolSms
 
     ''' <summary>Waits for the window of that title, focuses it and sends it the keys ("=text" types text).</summary>
     Public Sub Answer(ByVal title As String, ParamArray keys As String())
-        Dim win As String = Xdo("search", "--sync", "--name", title).Split(ChrW(10))(0)
-        Xdo("windowfocus", "--sync", win)
+        Xdo("windowfocus", "--sync", Window(title))
         For Each k As String In keys
             If k.StartsWith("=") Then Xdo("type", k.Substring(1)) Else Xdo("key", k)
         Next
     End Sub
 
-    Private Function Xdo(ParamArray args As String()) As String
+    ''' <summary>Waits for the shown top-level window of that title and gives its id.</summary>
+    Public Function Window(ByVal title As String) As String
+        Return Xdo("search", "--sync", "--onlyvisible", "--maxdepth", "1", "--name", title)
+    End Function
+
+    ''' <summary>Runs xdotool with these arguments and gives the first line it prints.</summary>
+    Public Function Xdo(ParamArray args As String()) As String
         Dim psi As New ProcessStartInfo("xdotool", String.Join(" ", args.Select(Function(a) """" & a & """")))
         psi.UseShellExecute = False
         psi.RedirectStandardOutput = True
         Using p As Process = Process.Start(psi)
             If Not p.WaitForExit(30000) Then p.Kill() : Throw New TimeoutException("xdotool " & String.Join(" ", args))
-            Return p.StandardOutput.ReadToEnd().Trim()
+            Return p.StandardOutput.ReadToEnd().Trim().Split(ChrW(10))(0)
         End Using
     End Function
 End Module

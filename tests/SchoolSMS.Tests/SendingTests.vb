@@ -99,10 +99,6 @@ Public Class SendingTests
         Assert.True(done())
     End Sub
 
-    Private Shared Function Field(ByVal frm As frmSMSReciever, ByVal name As String) As Object
-        Return GetType(frmSMSReciever).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm)
-    End Function
-
     ''' <summary>Runs act while the dialogs it opens are answered: Yes, and in frmSend2Many every number.</summary>
     Private Shared Sub Answering(ByVal act As Action)
         Using t As New Timer With {.Interval = 200}
