@@ -12,36 +12,10 @@ Public Class WizardTests
     ' What to do with each step when it shows; a step left open afterwards is closed.
     Private Steps As New Dictionary(Of String, Action(Of Form))
 
-    Private Failure As Exception
-
-    Private Sub OnIdle(ByVal sender As Object, ByVal e As EventArgs)
-        For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
-            If f.Visible Then
-                If Steps.ContainsKey(f.Name) Then
-                    Dim act As Action(Of Form) = Steps(f.Name)
-                    Steps.Remove(f.Name)
-                    Try
-                        act(f)
-                    Catch ex As Exception
-                        Failure = ex
-                        f.Close()
-                    End Try
-                Else
-                    f.Close()
-                End If
-                Exit For
-            End If
-        Next
-    End Sub
-
     Private Sub Walk(ByVal start As Action)
-        AddHandler Application.Idle, AddressOf OnIdle
-        Try
+        Using New WindowSteps(Steps, closeOthers:=True)
             start()
-        Finally
-            RemoveHandler Application.Idle, AddressOf OnIdle
-        End Try
-        If Failure IsNot Nothing Then Throw Failure
+        End Using
     End Sub
 
     ' A Jet database (a SQLite file, as the Jet stand-in reads it): students, their marks, the marks' classes.

@@ -11,6 +11,7 @@ Public Class ImportTests
 
     ' What to do with each wizard step (by form name) when it shows; ShowDialog blocks, so steps run from Idle.
     Private Steps As New Dictionary(Of String, Action(Of Form))
+    Private Driver As New WindowSteps(Steps)
     Private Ext As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".mdb")
 
     Public Sub New()
@@ -20,23 +21,11 @@ Public Class ImportTests
         DataConn.ExtDatabasePath = Ext
         DataConn.ExtDatabasePassword = ""
         DataConn.ExtDatatableList.Clear()
-        AddHandler Application.Idle, AddressOf OnIdle
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        RemoveHandler Application.Idle, AddressOf OnIdle
         IO.File.Delete(Ext)
-    End Sub
-
-    Private Sub OnIdle(ByVal sender As Object, ByVal e As EventArgs)
-        For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
-            If f.Visible AndAlso Steps.ContainsKey(f.Name) Then
-                Dim act As Action(Of Form) = Steps(f.Name)
-                Steps.Remove(f.Name)
-                act(f)
-                Exit For
-            End If
-        Next
+        Driver.Dispose()
     End Sub
 
     ' The external database the wizard imports from (a SQLite file, as the Jet stand-in keeps databases).

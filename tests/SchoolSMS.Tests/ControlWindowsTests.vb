@@ -13,21 +13,19 @@ Public Class ControlWindowsTests
 
     Private Const Key As String = "Software\PriroRio\SchoolSMS\"
     Private Steps As New Dictionary(Of String, Action(Of Form))
+    Private Driver As New WindowSteps(Steps)
     Private Answers As New Queue(Of DialogResult)
     Private Boxes As New List(Of String)
-    Private Failure As Exception
     Private WithEvents Clock As New Timer With {.Interval = 50, .Enabled = True}
 
     Public Sub New()
         NewTrial()
         TestDatabase.Fresh()
-        AddHandler Application.Idle, AddressOf OnIdle
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        RemoveHandler Application.Idle, AddressOf OnIdle
         Clock.Dispose()
-        If Failure IsNot Nothing Then Throw Failure
+        Driver.Dispose()
     End Sub
 
     Private Sub Clock_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Clock.Tick
@@ -35,22 +33,6 @@ Public Class ControlWindowsTests
             If f.Visible AndAlso f.GetType().Name = "MessageBoxForm" AndAlso Answers.Count > 0 Then
                 Boxes.Add(CStr(Field(f, "msgbox_text")))
                 f.DialogResult = Answers.Dequeue()
-            End If
-        Next
-    End Sub
-
-    Private Sub OnIdle(ByVal sender As Object, ByVal e As EventArgs)
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If f.Visible AndAlso Steps.ContainsKey(f.Name) Then
-                Dim act As Action(Of Form) = Steps(f.Name)
-                Steps.Remove(f.Name)
-                Try
-                    act(f)
-                Catch ex As Exception
-                    Failure = ex
-                    f.Close()
-                End Try
-                Return
             End If
         Next
     End Sub
