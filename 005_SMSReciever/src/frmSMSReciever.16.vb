@@ -384,6 +384,32 @@ Partial Public Class frmSMSReciever
 
 
     Private Sub mnuNShowMain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNShowMain.Click
+        If Not TrayPasswordAccepted() Then Exit Sub
+
+        If Me.WindowState = FormWindowState.Minimized Then
+            Me.WindowState = FormWindowState.Normal
+        End If
+        Me.Activate()
+        ' SizeChanged also hides the icon when the window returns to Normal. This line covers a
+        ' window that was not minimized.
+        NotifyIcon1.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' The tray menu's Open items open the window of the main window's button of the same name.
+    ''' </summary>
+    Private Sub TrayOpenMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click, MenuItem8.Click, MenuItem10.Click, MenuItem11.Click, MenuItem12.Click, MenuItem13.Click
+        If Not TrayPasswordAccepted() Then Exit Sub
+
+        If sender Is MenuItem7 Then ShowReceiverSenderWindow()
+        If sender Is MenuItem8 Then ShowPhoneNumbersWindow()
+        If sender Is MenuItem10 Then ShowSMSlogWindow()
+        If sender Is MenuItem11 Then ShowSmsTimerWindow()
+        If sender Is MenuItem12 Then ShowAdminControlWindow()
+        If sender Is MenuItem13 Then ShowUserControlWindow()
+    End Sub
+
+    Private Function TrayPasswordAccepted() As Boolean
         ' With protection on, a cancelled dialog or wrong credentials leave the window as it is.
         ' Only a wrong login is logged.
         If boolPasswordProtected Then
@@ -401,21 +427,15 @@ Partial Public Class frmSMSReciever
                         subItem = Nothing
                         itmLvw = Nothing
 
-                        Exit Sub
+                        Return False
                     End If
                 Case Else
-                    Exit Sub
+                    Return False
             End Select
         End If
 
-        If Me.WindowState = FormWindowState.Minimized Then
-            Me.WindowState = FormWindowState.Normal
-        End If
-        Me.Activate()
-        ' SizeChanged also hides the icon when the window returns to Normal. This line covers a
-        ' window that was not minimized.
-        NotifyIcon1.Visible = False
-    End Sub
+        Return True
+    End Function
 
     Private Sub frmSMSReciever_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         ' Key codes 113 to 119 are F2 to F8.

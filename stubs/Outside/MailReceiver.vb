@@ -1,6 +1,7 @@
 ' Stand-in for MailReceiver.Pop3, an outside POP3 mail component that can't be had here: a small
 ' real POP3 client over TCP (RFC 1939: USER/PASS, STAT, RETR, DELE, QUIT). Messages are numbered
-' from 1; Retrieve fills From, Subject and Body; deletions take effect at Disconnect (QUIT).
+' from 1; Retrieve fills From (the sender's address alone), Subject and Body; deletions take effect
+' at Disconnect (QUIT).
 
 Namespace MailReceiver
 
@@ -57,6 +58,8 @@ Namespace MailReceiver
                         inHeaders = False
                     ElseIf line.StartsWith("From:", StringComparison.OrdinalIgnoreCase) Then
                         _From = line.Substring(5).Trim()
+                        ' "Name <address>" gives the address inside < >.
+                        If _From.Contains("<") Then _From = _From.Substring(_From.LastIndexOf("<") + 1).Split(">"c)(0).Trim()
                     ElseIf line.StartsWith("Subject:", StringComparison.OrdinalIgnoreCase) Then
                         _Subject = line.Substring(8).Trim()
                     End If

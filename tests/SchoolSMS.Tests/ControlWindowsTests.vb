@@ -126,6 +126,38 @@ Public Class ControlWindowsTests
     End Sub
 
     <Fact>
+    Public Sub TheTraysOpenItemsOpenTheirWindowsAfterThePassword()
+        SetPP("Su", "admin", "Sp", "secret")
+        Registry.LocalMachine.CreateSubKey(Key & "Options").SetValue("Auto move to tray", True)
+        Try
+            Dim main As frmSMSReciever = StartMain()
+            Dim opened As New List(Of String)
+            Dim password As String = "wrong"
+            For Each item As MenuItem In {main.MenuItem7, main.MenuItem7, main.MenuItem8, main.MenuItem10, main.MenuItem11, main.MenuItem12, main.MenuItem13}
+                Steps("frmPassword") = Sub(f)
+                                           CType(f, frmPassword).txtUserName.Text = "admin"
+                                           CType(f, frmPassword).txtPassword.Text = password
+                                           f.DialogResult = DialogResult.OK
+                                       End Sub
+                For Each name As String In {"frmDataRS", "frmDataPN", "frmDataSMS", "frmTimer", "frmAdminCtrl", "frmUserCtrl"}
+                    Steps(name) = Sub(f)
+                                      opened.Add(f.Name)
+                                      f.Close()
+                                  End Sub
+                Next
+                item.PerformClick()
+                password = "secret"
+            Next
+            main.Close()
+            Assert.Equal("frmDataRS frmDataPN frmDataSMS frmTimer frmAdminCtrl frmUserCtrl", String.Join(" ", opened))
+            Assert.Contains(Text("strInvalidUNorPass"), main.lvwAppMessages.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text))
+        Finally
+            NewTrial()
+            Registry.LocalMachine.CreateSubKey(Key & "Options").DeleteValue("Auto move to tray", False)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TimerEntriesAreAddedSortedAndDeletedAndClosingStartsOrStopsTheTimer()
         Dim main As frmSMSReciever = StartMain()
         Dim early As Date = Date.Today.AddYears(1).AddHours(8)
@@ -204,6 +236,9 @@ Public Class ControlWindowsTests
         Dim sent As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Phones", "COM1", "sent.txt")
         IO.File.Delete(sent)
         Dim main As frmSMSReciever = StartMain()
+        main.txtPort.Text = "1"
+        main.cboConnectionMode.SelectedIndex = 0
+        main.cboConn1WorkAs.SelectedIndex = 1
         main.btnConnect.PerformClick()
         main.txtTekst.Text = "No school tomorrow"
         Dim seen As New List(Of Integer)

@@ -121,9 +121,9 @@ Public Class ReceivingTests
     <Fact>
     Public Sub AMessageOnThePhoneIsAnsweredFromTheData()
         Connect()
-        Assert.Equal("+111 Grade A", Receive("+111", "CODE12"))
+        Assert.Equal("+111 Grade A", Receive("+111", "code12"))
         Assert.Equal("+111 Data Not found!", Receive("+111", "CODE99"))
-        Assert.Equal("1 +111 CODE12|2 +111 Grade A|1 +111 CODE99|3 +111 CODE99|2 +111 Data Not found!",
+        Assert.Equal("1 +111 code12|2 +111 Grade A|1 +111 CODE99|3 +111 CODE99|2 +111 Data Not found!",
                      Rows("SELECT MessageType,MessageFromTo,MessageText FROM tblSMSdata ORDER BY [index]"))
         Assert.Equal("2 2 1", frm.sbpReceived.Text & " " & frm.sbpSent.Text & " " & frm.sbpInfo.Text)
         Assert.Equal("CODE99", frm.lvwInfoMonitor.Items(0).SubItems(2).Text)
@@ -143,7 +143,7 @@ Public Class ReceivingTests
 
     <Fact>
     Public Sub AMailToTheMailboxIsAnsweredByMail()
-        Dim mailbox As New List(Of String) From {"From: ann@school.test" & vbCrLf & "Subject: marks" & vbCrLf & vbCrLf & "CODE12"}
+        Dim mailbox As New List(Of String) From {"From: Ann Kovac <ann@school.test>" & vbCrLf & "Subject: marks" & vbCrLf & vbCrLf & "CODE12"}
         Dim outbox As New Text.StringBuilder
         Dim inData As Boolean
         Dim pop3 As Net.Sockets.TcpListener = Serve(1110, "+OK", Function(line)
