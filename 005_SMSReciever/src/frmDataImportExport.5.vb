@@ -74,8 +74,7 @@ Partial Public Class frmDataImportExport
         ' The whole database is emptied only after a backup file is known to exist. Emptying must
         ' run before Restore so restored rows do not mix with old ones.
         If IO.File.Exists(strAppDataDir + "\Backup\Backup_PN.xml") = True Then
-            ' All nine categories are cleared here, including the misc category, which DeleteData
-            ' never passes on.
+            ' All nine categories are cleared here, including the misc category.
             EmptyData(True, True, True, True, True, True, True, True, True) 'Clear all the database info
 
             Restore() 'Restore the database info
@@ -109,9 +108,8 @@ Partial Public Class frmDataImportExport
 
         Select Case MsgBoxResult
             Case MsgBoxResult.Yes
-                ' The ninth argument is always False here, whatever chkDMisc shows.
                 EmptyData(Me.chkDPhoneNumbers.Checked, Me.chkDReceiveSend.Checked, Me.chkDLog.Checked, Me.chkDAdminCtrl.Checked, Me.chkDUserCtrl.Checked, _
-                        Me.chkDSmsTimer.Checked, Me.chkDPresetMsg.Checked, Me.chkDCreditsTrans.Checked, False) 'Clear all the database info
+                        Me.chkDSmsTimer.Checked, Me.chkDPresetMsg.Checked, Me.chkDCreditsTrans.Checked, Me.chkDMisc.Checked) 'Clear all the database info
                 ' The boxes are cleared after a confirmed delete so the same categories are not
                 ' removed again by accident.
                 Me.chkDPhoneNumbers.Checked = False

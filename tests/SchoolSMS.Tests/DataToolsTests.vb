@@ -69,6 +69,7 @@ Public Class DataToolsTests
         frm.txtExportFileName.Text = "all"
         frm.rbExportText.Checked = format = "txt"
         frm.rbExportXml.Checked = format = "xml"
+        Assert.False(frm.rbExportExcel.Enabled)
         frm.btnISelAll.PerformClick()
         frm.btnExport.PerformClick()
         frm.Close()
@@ -122,11 +123,27 @@ Public Class DataToolsTests
         Dim frm As frmDataImportExport = Open(Of frmDataImportExport)()
         frm.chkDLog.Checked = True
         frm.chkDPresetMsg.Checked = True
+        frm.chkDMisc.Checked = True
         Answering(DialogResult.Yes, AddressOf frm.btnDeleteData.PerformClick)
         frm.Close()
         Dim after() As String = All()
-        Assert.Equal({"", ""}, {after(3), after(7)})
-        Assert.Equal(before.Where(Function(t, i) i <> 3 And i <> 7), after.Where(Function(t, i) i <> 3 And i <> 7))
+        Assert.Equal({"", "", ""}, {after(3), after(7), after(9)})
+        Assert.Equal(before.Where(Function(t, i) i <> 3 And i <> 7 And i <> 9), after.Where(Function(t, i) i <> 3 And i <> 7 And i <> 9))
+    End Sub
+
+    <Fact>
+    Public Sub BackupAndRestoreOnANewDatabaseKeepTheBlankLogo()
+        TestDatabase.Fresh()
+        Call New DatabaseConnection().SetDefaultValues()
+        If Directory.Exists(DataDir) Then Directory.Delete(DataDir, True)
+        Dim errorLog As String = Path.Combine(Application.StartupPath, "ErrorLog.txt")
+        File.Delete(errorLog)
+        Dim frm As frmDataImportExport = Open(Of frmDataImportExport)()
+        frm.btnBackup.PerformClick()
+        frm.btnRestore.PerformClick()
+        frm.Close()
+        Assert.NotEmpty(File.ReadAllBytes(Path.Combine(DataDir, "Backup", "ReportsLogo.bmp")))
+        Assert.False(File.Exists(errorLog))
     End Sub
 
 #End Region

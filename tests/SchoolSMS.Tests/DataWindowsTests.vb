@@ -204,6 +204,21 @@ Public Class DataWindowsTests
     End Sub
 
     <Fact>
+    Public Sub ANumberAddedTwiceStaysOneRow()
+        Fresh()
+        Dim frm As New frmDataPN
+        frm.Show()
+        For Each name As String In {"Ann", "Anna"}
+            frm.txtPhoneNo.Text = "111"
+            frm.txtName.Text = name
+            Yes(AddressOf frm.btnAdd.PerformClick)
+        Next
+        Assert.Equal("111,Ann", Rows("SELECT TelNo,Name FROM tblSMSTelNo"))
+        Assert.Equal("111", Cells(frm.lvwSMSPN, 2))
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub CreditsAddedFromThePhoneBookRaiseTheBalanceAndShowTheTransactions()
         Fresh()
         Registry.LocalMachine.CreateSubKey(Root & "Options").SetValue("Credit cost", 0.5D)
