@@ -45,7 +45,7 @@ Partial Public Class frmSMSReciever
         adapterTelNo.SelectCommand = sqlCommand
 
         'Fill dataset
-        dsTelNo.Clear()
+        dsTelNo.Reset()
         adapterTelNo.Fill(dsTelNo)
 
         ' OleDb binds parameters by position, not by name, so the order of the Parameters.Add
@@ -179,7 +179,7 @@ Partial Public Class frmSMSReciever
         adapterTelNo.SelectCommand = sqlCommand
 
         'Fill dataset
-        dsTelNo.Clear()
+        dsTelNo.Reset()
         adapterTelNo.Fill(dsTelNo)
 
         ' With no matching row the function returns Nothing.
@@ -212,7 +212,7 @@ Partial Public Class frmSMSReciever
         adapterTelNo.SelectCommand = sqlCommand
 
         'Fill dataset
-        dsTelNo.Clear()
+        dsTelNo.Reset()
         adapterTelNo.Fill(dsTelNo)
 
         If dsTelNo.Tables(0).Rows.Count > 0 Then

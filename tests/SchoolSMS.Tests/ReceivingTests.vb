@@ -118,6 +118,20 @@ Public Class ReceivingTests
         Return listener
     End Function
 
+    ' An SMTP server on 127.0.0.25:25 that keeps the mails it is given in outbox.
+    Private Shared Function ServeSmtp(ByVal outbox As Text.StringBuilder) As Net.Sockets.TcpListener
+        Dim inData As Boolean
+        Return Serve(25, "220 test", Function(line)
+                                         If inData Then
+                                             inData = line <> "."
+                                             outbox.AppendLine(line)
+                                             Return If(inData, Nothing, "250 OK")
+                                         End If
+                                         inData = line.StartsWith("DATA")
+                                         Return If(inData, "354 go on", If(line.StartsWith("QUIT"), "221 bye", "250 OK"))
+                                     End Function)
+    End Function
+
     <Fact>
     Public Sub AMessageOnThePhoneIsAnsweredFromTheData()
         Connect()
@@ -145,7 +159,6 @@ Public Class ReceivingTests
     Public Sub AMailToTheMailboxIsAnsweredByMail()
         Dim mailbox As New List(Of String) From {"From: Ann Kovac <ann@school.test>" & vbCrLf & "Subject: marks" & vbCrLf & vbCrLf & "CODE12"}
         Dim outbox As New Text.StringBuilder
-        Dim inData As Boolean
         Dim pop3 As Net.Sockets.TcpListener = Serve(1110, "+OK", Function(line)
                                                                     Dim arg() As String = line.Split(" "c)
                                                                     Select Case arg(0)
@@ -156,15 +169,7 @@ Public Class ReceivingTests
                                                                     End Select
                                                                     Return "+OK"
                                                                 End Function)
-        Dim smtp As Net.Sockets.TcpListener = Serve(25, "220 test", Function(line)
-                                                                       If inData Then
-                                                                           inData = line <> "."
-                                                                           outbox.AppendLine(line)
-                                                                           Return If(inData, Nothing, "250 OK")
-                                                                       End If
-                                                                       inData = line.StartsWith("DATA")
-                                                                       Return If(inData, "354 go on", If(line.StartsWith("QUIT"), "221 bye", "250 OK"))
-                                                                   End Function)
+        Dim smtp As Net.Sockets.TcpListener = ServeSmtp(outbox)
         Try
             SetValues("MailInfo\Pop3Server", "127.0.0.25", "MailInfo\Pop3Port", 1, "MailInfo\Pop3UserName", "school", "MailInfo\Pop3Password", PrivateKey.Encrypt("secret"),
                       "MailInfo\ConnName", "dial-up", "MailInfo\SmtpServer", "127.0.0.25", "MailInfo\Subject", "School SMS", "MailInfo\From", "sms@school.test")
@@ -182,6 +187,23 @@ Public Class ReceivingTests
             Assert.Equal("1", frm.sbpReceived.Text)
         Finally
             pop3.Stop()
+            smtp.Stop()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AnSmsIsAnsweredByMailToTheSendersAddress()
+        Dim outbox As New Text.StringBuilder
+        Dim smtp As Net.Sockets.TcpListener = ServeSmtp(outbox)
+        Try
+            SetValues("MailInfo\SmtpServer", "127.0.0.25", "MailInfo\From", "sms@school.test", "MailInfo\ConnName", "dial-up")
+            Connect()
+            frm.cboConnectionMode2.SelectedIndex = 6
+            frm.btnConnect2.PerformClick()
+            Inbox("+111", "CODE12")
+            Pump(Function() outbox.ToString.Contains("Grade A"))
+            Assert.Contains("To: <ann@school.test>", outbox.ToString)
+        Finally
             smtp.Stop()
         End Try
     End Sub
