@@ -749,36 +749,11 @@ Partial Public Class frmSMSReciever
     End Sub
 
     ''' <summary>
-    ''' Only the left button restores the window, with the same password check as
-    ''' mnuNShowMain_Click.
+    ''' Only the left button restores the window, as mnuNShowMain_Click does (with its password
+    ''' check).
     ''' </summary>
     Private Sub NotifyIcon1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseUp
-        If e.Button = MouseButtons.Left Then
-            If boolPasswordProtected Then
-                Dim frmPass As New frmPassword()
-                frmPass.ShowDialog()
-
-                Select Case frmPass.DialogResult
-                    Case DialogResult.OK
-                        If Not (strPassUserName = frmPass.txtUserName.Text And strPassPassword = frmPass.txtPassword.Text) Then
-                            Dim itmLvw As ListViewItem = lvwAppMessages.Items.Insert(0, Date.Now())
-                            Dim subItem As ListViewItem.ListViewSubItem = itmLvw.SubItems.Add(LocRM.GetString("strInvalidUNorPass"))
-                            subItem = Nothing
-                            itmLvw = Nothing
-
-                            Exit Sub
-                        End If
-                    Case Else
-                        Exit Sub
-                End Select
-            End If
-
-            If Me.WindowState = FormWindowState.Minimized Then
-                Me.WindowState = FormWindowState.Normal
-            End If
-            Me.Activate()
-            NotifyIcon1.Visible = False
-        End If
+        If e.Button = MouseButtons.Left Then mnuNShowMain_Click(sender, e)
     End Sub
 
 End Class
