@@ -152,9 +152,11 @@ Public Class DataToolsTests
 
     ''' <summary>School SMS's settings as they are now; the action puts them back, for the tests after.</summary>
     Private Shared Function Kept() As Action
-        Dim keys() As RegistryKey = {"", "\Options", "\Options\InfoSMS", "\Connection1", "\Connection2", "\Reports"}.Select(Function(k) Registry.LocalMachine.CreateSubKey(Key & k)).ToArray()
-        Dim saved = keys.Select(Function(k) k.GetValueNames().ToDictionary(Function(n) n, Function(n) k.GetValue(n))).ToArray()
+        ' The keys are opened again to put the values back: under Mono, the program's Close of a key ends every open handle to it.
+        Dim open As Func(Of RegistryKey()) = Function() {"", "\Options", "\Options\InfoSMS", "\Connection1", "\Connection2", "\Reports"}.Select(Function(k) Registry.LocalMachine.CreateSubKey(Key & k)).ToArray()
+        Dim saved = open().Select(Function(k) k.GetValueNames().ToDictionary(Function(n) n, Function(n) k.GetValue(n))).ToArray()
         Return Sub()
+                   Dim keys() As RegistryKey = open()
                    For i As Integer = 0 To keys.Length - 1
                        For Each name As String In keys(i).GetValueNames().Except(saved(i).Keys).ToArray()
                            keys(i).DeleteValue(name)
