@@ -18,9 +18,9 @@ Partial Public Class CheckDatabase
 
    Private Sub CheckDatabase_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
-        ' Any error below goes on to the next statement, so a failed open or badly formed join
-        ' text leaves the grid empty instead of raising.
-        On Error Resume Next
+        ' Any error below jumps to LoadError, which reports it and keeps Next from passing on
+        ' a failed open or badly formed join text.
+        On Error GoTo LoadError
 
         Dim i As Integer
         Dim lvi As ListViewItem
@@ -120,6 +120,12 @@ Partial Public Class CheckDatabase
         Next i
 
         sqlConn.Close()
+        Exit Sub
+
+LoadError:
+        MsgBox(Err.Description)
+        btnNext.Enabled = False
+        If sqlConn IsNot Nothing Then sqlConn.Close()
 
     End Sub
 	Private Sub btnBack_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnBack.Click
