@@ -104,12 +104,14 @@ Public Class DatabaseConnection
 
         ' SetValue with an Integer stores a DWord value.
         Reg.SetValue("Type", [Type])
+        Reg.Close()
     End Sub
 
     Private Sub WritteRegDatabasePath(ByVal Path As String)
         Dim Reg As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Database\DataReceiveSend")
 
         Reg.SetValue("Path", Path)
+        Reg.Close()
     End Sub
 
     Private Sub WritteRegDatabasePassword(ByVal Password As String)
@@ -117,28 +119,32 @@ Public Class DatabaseConnection
         ' VB treats Nothing as equal to "", so a null password also takes this branch. Only a
         ' non-empty password goes through PrivateKey.Encrypt before it is stored.
         If Password = "" Then
-            Reg.SetValue("Password", Password)
+            Reg.SetValue("Password", "")
         Else
             Reg.SetValue("Password", PrivateKey.Encrypt(Password))
         End If
+        Reg.Close()
     End Sub
 
     Private Sub WritteRegDatabaseConnectionString(ByVal ConnectionString As String)
         Dim Reg As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Database\DataReceiveSend")
 
         Reg.SetValue("ConnectionString", ConnectionString)
+        Reg.Close()
     End Sub
 
     Private Sub WritteRegDatabaseReceiveString(ByVal ReceiveString As String)
         Dim Reg As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Database\DataReceiveSend")
 
         Reg.SetValue("ReceiveString", ReceiveString)
+        Reg.Close()
     End Sub
 
     Private Sub WritteRegDatabasePhoneString(ByVal PhoneString As String)
         Dim Reg As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Database\DataReceiveSend")
 
         Reg.SetValue("PhoneString", PhoneString)
+        Reg.Close()
     End Sub
 
     Public Sub WritteRegistryDataDefault()
