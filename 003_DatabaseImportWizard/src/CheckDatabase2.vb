@@ -29,9 +29,9 @@ Public Class CheckDatabase2
     End Sub
 
     Private Sub CheckDatabase2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' With this setting a failing statement is skipped rather than raised, so a failed open or
-        ' query leaves the list empty or partly filled.
-        On Error Resume Next
+        ' With this setting a failing open or query stops the load and the error is shown to the
+        ' user; the list may be left empty or partly filled.
+        On Error GoTo LoadError
 
         ' An empty password leaves the Jet password option out of the connection string entirely.
         If DataConn.ExtDatabasePassword = "" Then
@@ -65,6 +65,10 @@ Public Class CheckDatabase2
         Next I
 
         sqlConn.Close()
+        Exit Sub
+
+LoadError:
+        MessageBox.Show(Err.Description)
     End Sub
 
     Private Sub btnBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBack.Click
