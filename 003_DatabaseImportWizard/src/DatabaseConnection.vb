@@ -82,6 +82,7 @@ Public Class DatabaseConnection
         ' write rights to that hive, or it throws.
         sk = LocalMachine.CreateSubKey(strKey)
         sk.SetValue("Path", Path)
+        sk.Close()
 
 
     End Sub
@@ -101,6 +102,7 @@ Public Class DatabaseConnection
         Else
             sk.SetValue("Password", PrivateKey.Encrypt(Password))
         End If
+        sk.Close()
 
     End Sub
 
@@ -112,6 +114,7 @@ Public Class DatabaseConnection
         strKey = "Software\PriroRio\SchoolSMS\Database\Import"
         sk = LocalMachine.CreateSubKey(strKey)
         sk.SetValue("ExtPNConnectionString", ConnectionString)
+        sk.Close()
     End Sub
 
     Private Sub WritteRegExtDatabaseRSConnectionString(ByVal ConnectionString As String)
@@ -122,6 +125,7 @@ Public Class DatabaseConnection
         strKey = "Software\PriroRio\SchoolSMS\Database\Import"
         sk = LocalMachine.CreateSubKey(strKey)
         sk.SetValue("ExtRSConnectionString", ConnectionString)
+        sk.Close()
     End Sub
     ''' <summary>
     ''' Saves only the path and password; the two queries are saved separately by WritteRegConnPN
