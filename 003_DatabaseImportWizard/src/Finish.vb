@@ -65,6 +65,8 @@ Public Class Finish
         Else
             strConn2 = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DataConn.ExtDatabasePath & ";Jet OLEDB:Database Password=" & DataConn.ExtDatabasePassword & ";Mode=ReadWrite"
         End If
+        If Not sqlConn2 Is Nothing Then sqlConn2.Close()
+        sqlConn.Close()
         sqlConn2 = New System.Data.OleDb.OleDbConnection(strConn2)
         sqlConn2.Open()
         sqlConn.Open()
@@ -73,6 +75,7 @@ Public Class Finish
         Dim cmd2 As New System.Data.OleDb.OleDbCommand(DataConn.PNConnectionString, sqlConn2)
         cmd2.CommandType = CommandType.Text
         aPNtest.SelectCommand = cmd2
+        dsPNtest.Clear()
         aPNtest.Fill(dsPNtest)
         With pbPN
             .Value = 0
@@ -123,6 +126,8 @@ Public Class Finish
         Else
             strConn2 = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DataConn.ExtDatabasePath & ";Jet OLEDB:Database Password=" & DataConn.ExtDatabasePassword & ";Mode=ReadWrite"
         End If
+        If Not sqlConn2 Is Nothing Then sqlConn2.Close()
+        sqlConn.Close()
         sqlConn2 = New System.Data.OleDb.OleDbConnection(strConn2)
         sqlConn2.Open()
         sqlConn.Open()
@@ -130,6 +135,7 @@ Public Class Finish
         Dim cmd2 As New System.Data.OleDb.OleDbCommand(DataConn.RSConnectionString, sqlConn2)
         cmd2.CommandType = CommandType.Text
         aRStest.SelectCommand = cmd2
+        dsRStest.Clear()
         aRStest.Fill(dsRStest)
         With pbRS
             .Value = 0
