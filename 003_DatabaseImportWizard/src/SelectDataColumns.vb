@@ -22,6 +22,7 @@ Public Class SelectDataColumns
         ' The connection is open only while Load runs and is closed at the end of it.
         sqlConn = New System.Data.OleDb.OleDbConnection(strConn)
         sqlConn.Open()
+        Try
 
         Dim sqlDA As System.Data.OleDb.OleDbDataAdapter
         Dim sqlCmd As System.Data.OleDb.OleDbCommand
@@ -51,7 +52,9 @@ Public Class SelectDataColumns
 
         Next
 
-        sqlConn.Close()
+        Finally
+            sqlConn.Close()
+        End Try
 
     End Sub
 
@@ -113,10 +116,11 @@ Public Class SelectDataColumns
                     DataConn.PNConnectionString += " FROM " & txtJoinPN.Text
                 End If
             End If
+        Else
+            Exit Sub
         End If
 
-        ' Also reached when no phone column was chosen; PNConnectionString then keeps whatever
-        ' value it held before.
+        ' Reached only when a phone column was chosen.
         Me.Hide()
         Dim DBGrid As New Finish
         DBGrid.ShowDialog()
