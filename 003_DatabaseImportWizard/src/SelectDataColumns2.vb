@@ -28,6 +28,7 @@ Public Class SelectDataColumns2
         End If
         sqlConn = New OleDbConnection(strConn)
         sqlConn.Open()
+        Try
         Dim i As Integer
         Dim j As Integer
         Dim qqq As Object
@@ -35,7 +36,7 @@ Public Class SelectDataColumns2
             Dim sqlDataAdapter As New OleDbDataAdapter()
             Dim sqlDataSet As New DataSet()
             ' Only the column names and types of the filled table are used here.
-            Dim sqlSelect As New OleDbCommand("SELECT * FROM " & DataConn.ExtDatatableList(i), sqlConn)
+            Dim sqlSelect As New OleDbCommand("SELECT * FROM [" & DataConn.ExtDatatableList(i) & "]", sqlConn)
             sqlSelect.CommandType = CommandType.Text
             sqlDataAdapter.SelectCommand = sqlSelect
             sqlDataAdapter.Fill(sqlDataSet)
@@ -54,7 +55,9 @@ Public Class SelectDataColumns2
                 cboCombo8.Items.Add(DataConn.ExtDatatableList(i) & "." & sqlDataSet.Tables(0).Columns(j).ColumnName)
             Next
         Next
-        sqlConn.Close()
+        Finally
+            sqlConn.Close()
+        End Try
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
