@@ -96,6 +96,8 @@ Public Class DatabaseConnection
 			Return CType(objPath, String)
 		Catch
 			Return Application.StartupPath & "\Database.mdb"
+		Finally
+			If RegKey IsNot Nothing AndAlso RegKey IsNot Registry.LocalMachine Then RegKey.Close()
 		End Try
 	End Function
 
@@ -107,6 +109,8 @@ Public Class DatabaseConnection
 			Return CType(objConnectionString, String)
 		Catch
 			Return "SELECT tblSMSRS.TelNo AS Phone,tblSMSRS.SMSRecieve AS Receive,tblSMSRS.SMSSend AS Send FROM (tblSMSTelNo INNER JOIN tblSMSRS ON tblSMSTelNo.TelNo = tblSMSRS.TelNo) WHERE (tblSMSRS.TelNo = @TelNo)"
+		Finally
+			If RegKey IsNot Nothing AndAlso RegKey IsNot Registry.LocalMachine Then RegKey.Close()
 		End Try
 	End Function
 
@@ -118,6 +122,8 @@ Public Class DatabaseConnection
 			Return CType(objReceiveString, String)
 		Catch
 			Return "SMSRecieve"
+		Finally
+			If RegKey IsNot Nothing AndAlso RegKey IsNot Registry.LocalMachine Then RegKey.Close()
 		End Try
 	End Function
 
@@ -129,6 +135,8 @@ Public Class DatabaseConnection
 			Return CType(objPhoneString, String)
 		Catch
 			Return "TelNo"
+		Finally
+			If RegKey IsNot Nothing AndAlso RegKey IsNot Registry.LocalMachine Then RegKey.Close()
 		End Try
 	End Function
 
@@ -142,6 +150,8 @@ Public Class DatabaseConnection
 			Return CType(objType, Integer)
 		Catch
 			Return 0
+		Finally
+			If RegKey IsNot Nothing AndAlso RegKey IsNot Registry.LocalMachine Then RegKey.Close()
 		End Try
 	End Function
 
@@ -156,6 +166,8 @@ Public Class DatabaseConnection
 			Return PrivateKey.Decrypt(objPassword)
 		Catch
 			Return ""
+		Finally
+			If RegKey IsNot Nothing AndAlso RegKey IsNot Registry.LocalMachine Then RegKey.Close()
 		End Try
 	End Function
 
@@ -165,36 +177,42 @@ Public Class DatabaseConnection
 		' so a refused write under LocalMachine reaches the caller.
 		RegKey = RegKey.CreateSubKey("Software\PriroRio\SchoolSMS\Database\DataReceiveSend")
 		RegKey.SetValue("Type", Type)
+		RegKey.Close()
 	End Sub
 
 	Private Sub WritteRegPath(ByVal Path As String)
 		Dim RegKey As RegistryKey = Registry.LocalMachine
 		RegKey = RegKey.CreateSubKey("Software\PriroRio\SchoolSMS\Database\DataReceiveSend")
 		RegKey.SetValue("Path", Path)
+		RegKey.Close()
 	End Sub
 
 	Private Sub WritteRegPassword(ByVal Password As String)
 		Dim RegKey As RegistryKey = Registry.LocalMachine
 		RegKey = RegKey.CreateSubKey("Software\PriroRio\SchoolSMS\Database\DataReceiveSend")
 		RegKey.SetValue("Password", PrivateKey.Encrypt(Password)) ' Encrypt the Password
+		RegKey.Close()
 	End Sub
 
 	Private Sub WritteRegConnectionString(ByVal ConnectionString As String)
 		Dim RegKey As RegistryKey = Registry.LocalMachine
 		RegKey = RegKey.CreateSubKey("Software\PriroRio\SchoolSMS\Database\DataReceiveSend")
 		RegKey.SetValue("ConnectionString", ConnectionString)
+		RegKey.Close()
 	End Sub
 
 	Private Sub WritteRegReceiveString(ByVal ReceiveString As String)
 		Dim RegKey As RegistryKey = Registry.LocalMachine
 		RegKey = RegKey.CreateSubKey("Software\PriroRio\SchoolSMS\Database\DataReceiveSend")
 		RegKey.SetValue("ReceiveString", ReceiveString)
+		RegKey.Close()
 	End Sub
 
 	Private Sub WritteRegPhoneString(ByVal PhoneString As String)
 		Dim RegKey As RegistryKey = Registry.LocalMachine
 		RegKey = RegKey.CreateSubKey("Software\PriroRio\SchoolSMS\Database\DataReceiveSend")
 		RegKey.SetValue("PhoneString", PhoneString)
+		RegKey.Close()
 	End Sub
 
 
