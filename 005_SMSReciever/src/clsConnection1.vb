@@ -66,12 +66,15 @@ Public Class clsConnection1
             End If
         Catch
             Return MyDefault
+        Finally
+            CloseKey(MyReg)
         End Try
     End Function
     Private Sub WritteComPort(ByVal ComPort As Short)
         Dim MyReg As RegistryKey
         MyReg = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Connection1")
         MyReg.SetValue("COM port", ComPort)
+        MyReg.Close()
     End Sub
 #End Region
 
@@ -107,12 +110,15 @@ Public Class clsConnection1
             End If
         Catch
             Return MyDefault
+        Finally
+            CloseKey(MyReg)
         End Try
     End Function
     Private Sub WritteConnectionMode(ByVal ConnectionMode As Integer)
         Dim MyReg As RegistryKey
         MyReg = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Connection1")
         MyReg.SetValue("Connection", ConnectionMode)
+        MyReg.Close()
     End Sub
 #End Region
 
@@ -147,12 +153,15 @@ Public Class clsConnection1
             End If
         Catch
             Return MyDefault
+        Finally
+            CloseKey(MyReg)
         End Try
     End Function
     Private Sub WritteConnectionWorkAs(ByVal ConnectionWorkAs As Integer)
         Dim MyReg As RegistryKey
         MyReg = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Connection1")
         MyReg.SetValue("Connection1WorkAs", ConnectionWorkAs)
+        MyReg.Close()
     End Sub
 #End Region
 
@@ -182,6 +191,8 @@ Public Class clsConnection1
             Return CType(Pname, Boolean)
         Catch
             Return MyDefault
+        Finally
+            CloseKey(MyReg)
         End Try
     End Function
 #End Region
@@ -206,6 +217,7 @@ Public Class clsConnection1
         Dim MyReg As RegistryKey
         MyReg = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\MailInfo")
         MyReg.SetValue("Pop3Server", Pop3Server)
+        MyReg.Close()
     End Sub
     Private Function fReadMailPop3Server() As String
         Dim MyReg As RegistryKey
@@ -223,6 +235,8 @@ Public Class clsConnection1
             End If
         Catch
             Return MyDefault
+        Finally
+            CloseKey(MyReg)
         End Try
     End Function
 #End Region
@@ -244,6 +258,7 @@ Public Class clsConnection1
         Dim MyReg As RegistryKey
         MyReg = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\MailInfo")
         MyReg.SetValue("Pop3Port", Pop3Port)
+        MyReg.Close()
     End Sub
     Private Function fReadMailPop3Port() As Integer
         Dim MyReg As RegistryKey
@@ -253,15 +268,17 @@ Public Class clsConnection1
         Try
             MyReg = MyReg.OpenSubKey("Software\PriroRio\SchoolSMS\MailInfo")
             Pname = MyReg.GetValue("Pop3Port")
-            ' A missing value compares as zero and returns 0. The 110 default applies only when
-            ' the MailInfo subkey is absent or the read throws.
-            If Pname >= 0 Then
+            ' A missing value, an absent MailInfo subkey or a failed read gives the 110
+            ' default.
+            If Not Pname Is Nothing AndAlso Pname >= 0 Then
                 Return CType(Pname, Integer)
             Else
                 Return MyDefault
             End If
         Catch
             Return MyDefault
+        Finally
+            CloseKey(MyReg)
         End Try
     End Function
 #End Region
@@ -283,6 +300,7 @@ Public Class clsConnection1
         Dim MyReg As RegistryKey
         MyReg = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\MailInfo")
         MyReg.SetValue("Pop3UserName", Pop3UserName)
+        MyReg.Close()
     End Sub
     Private Function fReadMailPop3UserName() As String
         Dim MyReg As RegistryKey
@@ -299,6 +317,8 @@ Public Class clsConnection1
             End If
         Catch
             Return MyDefault
+        Finally
+            CloseKey(MyReg)
         End Try
     End Function
 #End Region
@@ -322,6 +342,7 @@ Public Class clsConnection1
         ' Stored only in encrypted form. Readers must go through PrivateKey.Decrypt, so the two
         ' calls have to stay paired.
         MyReg.SetValue("Pop3Password", PrivateKey.Encrypt(Pop3Password))
+        MyReg.Close()
     End Sub
     Private Function fReadMailPop3Password() As String
         Dim MyReg As RegistryKey
@@ -339,6 +360,8 @@ Public Class clsConnection1
             End If
         Catch
             Return MyDefault
+        Finally
+            CloseKey(MyReg)
         End Try
     End Function
 #End Region
@@ -360,6 +383,7 @@ Public Class clsConnection1
         Dim MyReg As RegistryKey
         MyReg = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\MailInfo")
         MyReg.SetValue("ConnName", ConnName)
+        MyReg.Close()
     End Sub
     Private Function fReadMailConnName() As String
         Dim MyReg As RegistryKey
@@ -376,6 +400,8 @@ Public Class clsConnection1
             End If
         Catch
             Return MyDefault
+        Finally
+            CloseKey(MyReg)
         End Try
     End Function
 #End Region
@@ -404,6 +430,8 @@ Public Class clsConnection1
             Return CType(Pname, Boolean)
         Catch
             Return True
+        Finally
+            CloseKey(MyReg)
         End Try
     End Function
 #End Region
@@ -435,6 +463,8 @@ Public Class clsConnection1
             End If
         Catch
             Return DefaultValue
+        Finally
+            CloseKey(MyReg)
         End Try
     End Function
 #End Region
@@ -465,6 +495,8 @@ Public Class clsConnection1
             End If
         Catch
             Return DefaultValue
+        Finally
+            CloseKey(MyReg)
         End Try
     End Function
 #End Region
@@ -495,6 +527,8 @@ Public Class clsConnection1
             End If
         Catch
             Return DefaultValue
+        Finally
+            CloseKey(MyReg)
         End Try
     End Function
 #End Region
@@ -524,6 +558,8 @@ Public Class clsConnection1
             End If
         Catch
             Return DefaultValue
+        Finally
+            CloseKey(MyReg)
         End Try
     End Function
 
@@ -553,6 +589,10 @@ Public Class clsConnection1
         End Set
     End Property
 #End Region
+
+    Private Sub CloseKey(ByVal Key As RegistryKey)
+        If Not Key Is Nothing AndAlso Not Key Is Registry.LocalMachine Then Key.Close()
+    End Sub
 
     Public Sub New()
         m_Connected = False
