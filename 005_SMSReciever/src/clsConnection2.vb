@@ -220,6 +220,8 @@ Public Class clsConnection2
 			End If
 		Catch
 			Return 1
+		Finally
+			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
 		End Try
 	End Function
 	''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
@@ -229,6 +231,7 @@ Public Class clsConnection2
 		Dim RegKey As RegistryKey = Registry.LocalMachine
 		RegKey = RegKey.CreateSubKey("Software\PriroRio\SchoolSMS\Connection2")
 		RegKey.SetValue("COM port", ComPort)
+		RegKey.Close()
 	End Sub
 
 	''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
@@ -248,6 +251,8 @@ Public Class clsConnection2
 			End If
 		Catch
 			Return SMSConnectionMode.SMSC
+		Finally
+			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
 		End Try
 	End Function
 
@@ -258,6 +263,7 @@ Public Class clsConnection2
 		Dim RegKey As RegistryKey = Registry.LocalMachine
 		RegKey = RegKey.CreateSubKey("Software\PriroRio\SchoolSMS\Connection2")
 		RegKey.SetValue("Connection", ConnectionMode)
+		RegKey.Close()
 	End Sub
 
 
@@ -275,6 +281,8 @@ Public Class clsConnection2
 			End If
 		Catch
 			Return SMSConnWorkAs.SenderSMSCClickatell
+		Finally
+			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
 		End Try
 	End Function
 
@@ -283,6 +291,7 @@ Public Class clsConnection2
 		Dim RegKey As RegistryKey = Registry.LocalMachine
 		RegKey = RegKey.CreateSubKey("Software\PriroRio\SchoolSMS\Connection2")
 		RegKey.SetValue("Connection2WorkAs", ConnectionWorkAs)
+		RegKey.Close()
 	End Sub
 
 
@@ -298,6 +307,8 @@ Public Class clsConnection2
 			AutoConnect = CType(objAutoConnect, Boolean)
 		Catch
 			AutoConnect = False
+		Finally
+			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
 		End Try
 		Return AutoConnect
 	End Function
@@ -306,6 +317,7 @@ Public Class clsConnection2
 		Dim RegKey As RegistryKey = Registry.LocalMachine
 		RegKey = RegKey.CreateSubKey("Software\PriroRio\SchoolSMS\SMScInfo")
 		RegKey.SetValue("APIid", ApiID)
+		RegKey.Close()
 	End Sub
 	Private Function fReadSmscApiID() As String
 		Dim RegKey As RegistryKey = Registry.LocalMachine
@@ -322,6 +334,8 @@ Public Class clsConnection2
 			End If
 		Catch
 			Return ""
+		Finally
+			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
 		End Try
 	End Function
 
@@ -329,6 +343,7 @@ Public Class clsConnection2
 		Dim RegKey As RegistryKey = Registry.LocalMachine
 		RegKey = RegKey.CreateSubKey("Software\PriroRio\SchoolSMS\SMScInfo")
 		RegKey.SetValue("UserName", Account)
+		RegKey.Close()
 	End Sub
 	Private Function fReadSmscAccount() As String
 		Dim RegKey As RegistryKey = Registry.LocalMachine
@@ -342,6 +357,8 @@ Public Class clsConnection2
 			End If
 		Catch
 			Return ""
+		Finally
+			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
 		End Try
 	End Function
 
@@ -349,6 +366,7 @@ Public Class clsConnection2
 		Dim RegKey As RegistryKey = Registry.LocalMachine
 		RegKey = RegKey.CreateSubKey("Software\PriroRio\SchoolSMS\SMScInfo")
 		RegKey.SetValue("Password", Password)
+		RegKey.Close()
 	End Sub
 	Private Function fReadSmscPassword() As String
 		Dim RegKey As RegistryKey = Registry.LocalMachine
@@ -362,6 +380,8 @@ Public Class clsConnection2
 			End If
 		Catch
 			Return ""
+		Finally
+			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
 		End Try
 	End Function
 
@@ -369,6 +389,7 @@ Public Class clsConnection2
 		Dim RegKey As RegistryKey = Registry.LocalMachine
 		RegKey = RegKey.CreateSubKey("Software\PriroRio\SchoolSMS\SMScInfo")
 		RegKey.SetValue("From", From)
+		RegKey.Close()
 	End Sub
 	Private Function fReadSmscFrom() As String
 		Dim RegKey As RegistryKey = Registry.LocalMachine
@@ -382,6 +403,8 @@ Public Class clsConnection2
 			End If
 		Catch
 			Return ""
+		Finally
+			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
 		End Try
 	End Function
 
@@ -394,6 +417,7 @@ Public Class clsConnection2
 		' Kept under MailInfo, apart from SMScInfo, so the two "From" values do not overwrite each
 		' other.
 		RegKey.SetValue("From", From)
+		RegKey.Close()
 	End Sub
 	Private Function fReadMailFrom() As String
 		Dim RegKey As RegistryKey = Registry.LocalMachine
@@ -407,6 +431,8 @@ Public Class clsConnection2
 			End If
 		Catch
 			Return ""
+		Finally
+			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
 		End Try
 	End Function
 
@@ -414,6 +440,7 @@ Public Class clsConnection2
 		Dim RegKey As RegistryKey = Registry.LocalMachine
 		RegKey = RegKey.CreateSubKey("Software\PriroRio\SchoolSMS\MailInfo")
 		RegKey.SetValue("Subject", Subject)
+		RegKey.Close()
 	End Sub
 	Private Function fReadMailSubject() As String
 		Dim RegKey As RegistryKey = Registry.LocalMachine
@@ -427,6 +454,8 @@ Public Class clsConnection2
 			End If
 		Catch
 			Return ""
+		Finally
+			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
 		End Try
 	End Function
 
@@ -434,6 +463,7 @@ Public Class clsConnection2
 		Dim RegKey As RegistryKey = Registry.LocalMachine
 		RegKey = RegKey.CreateSubKey("Software\PriroRio\SchoolSMS\MailInfo")
 		RegKey.SetValue("SmtpServer", SmtpServer)
+		RegKey.Close()
 	End Sub
 	Private Function fReadMailSmtpServer() As String
 		Dim RegKey As RegistryKey = Registry.LocalMachine
@@ -447,6 +477,8 @@ Public Class clsConnection2
 			End If
 		Catch
 			Return ""
+		Finally
+			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
 		End Try
 	End Function
 
@@ -454,6 +486,7 @@ Public Class clsConnection2
 		Dim RegKey As RegistryKey = Registry.LocalMachine
 		RegKey = RegKey.CreateSubKey("Software\PriroRio\SchoolSMS\MailInfo")
 		RegKey.SetValue("ConnName", ConnName)
+		RegKey.Close()
 	End Sub
 	Private Function fReadMailConnName() As String
 		Dim RegKey As RegistryKey = Registry.LocalMachine
@@ -467,6 +500,8 @@ Public Class clsConnection2
 			End If
 		Catch
 			Return ""
+		Finally
+			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
 		End Try
 	End Function
 
@@ -480,6 +515,8 @@ Public Class clsConnection2
 			Return CType(objPhoneAutoDeleteMsg, Boolean)
 		Catch
 			Return True
+		Finally
+			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
 		End Try
 	End Function
 
@@ -497,6 +534,8 @@ Public Class clsConnection2
 			End If
 		Catch
 			Return 10
+		Finally
+			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
 		End Try
 	End Function
 
@@ -515,6 +554,8 @@ Public Class clsConnection2
 			End If
 		Catch
 			Return 5
+		Finally
+			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
 		End Try
 	End Function
 #End Region
