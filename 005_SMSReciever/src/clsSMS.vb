@@ -220,6 +220,8 @@ Public Class clsSMS
             Return CType(OBJ, clsSMS.SMSAction)
         Catch
             Return SMSAction.SendTextMessage
+        Finally
+            If Not install Is Nothing AndAlso Not install Is Microsoft.Win32.Registry.LocalMachine Then install.Close()
         End Try
 
     End Function
@@ -234,6 +236,8 @@ Public Class clsSMS
             Return CType(OBJ, clsSMS.SMSSendType)
         Catch
             Return SMSSendType.Allways
+        Finally
+            If Not install Is Nothing AndAlso Not install Is Microsoft.Win32.Registry.LocalMachine Then install.Close()
         End Try
 
     End Function
@@ -242,12 +246,14 @@ Public Class clsSMS
         Dim install As Microsoft.Win32.RegistryKey
         install = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS")
         install.SetValue("Action", Action)
+        install.Close()
     End Sub
 
     Private Sub WritteSendType(ByVal SendType As Integer)
         Dim install As Microsoft.Win32.RegistryKey
         install = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS")
         install.SetValue("SendType", SendType)
+        install.Close()
     End Sub
 
     Private Function fReadAuthorizationRequired() As Boolean
@@ -261,6 +267,8 @@ Public Class clsSMS
             Return CType(OBJ, Boolean)
         Catch
             Return False
+        Finally
+            If Not install Is Nothing AndAlso Not install Is Microsoft.Win32.Registry.LocalMachine Then install.Close()
         End Try
     End Function
 
@@ -268,6 +276,7 @@ Public Class clsSMS
         Dim install As Microsoft.Win32.RegistryKey
         install = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS")
         install.SetValue("Authorization", AuthorizationRequired)
+        install.Close()
     End Sub
 
     Private Function fReadCreditsRequired() As Boolean
@@ -279,6 +288,8 @@ Public Class clsSMS
             Return CType(OBJ, Boolean)
         Catch
             Return False
+        Finally
+            If Not install Is Nothing AndAlso Not install Is Microsoft.Win32.Registry.LocalMachine Then install.Close()
         End Try
     End Function
 
@@ -286,6 +297,7 @@ Public Class clsSMS
         Dim install As Microsoft.Win32.RegistryKey
         install = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS")
         install.SetValue("Credits", CreditsRequired)
+        install.Close()
     End Sub
 
     Private Function fReadValidity() As Short
@@ -300,6 +312,8 @@ Public Class clsSMS
             Return 255
         Catch
             Return 255
+        Finally
+            If Not install Is Nothing AndAlso Not install Is Microsoft.Win32.Registry.LocalMachine Then install.Close()
         End Try
     End Function
 
@@ -309,6 +323,7 @@ Public Class clsSMS
         ' A Short is not an Int32, so SetValue stores it as a string, which CType converts
         ' back on read.
         install.SetValue("Validity", Validity)
+        install.Close()
     End Sub
 
     Private Function fReadWorkAsServer() As Boolean
@@ -323,6 +338,8 @@ Public Class clsSMS
             Return True
         Catch
             Return True
+        Finally
+            If Not install Is Nothing AndAlso Not install Is Microsoft.Win32.Registry.LocalMachine Then install.Close()
         End Try
     End Function
 
@@ -330,6 +347,7 @@ Public Class clsSMS
         Dim install As Microsoft.Win32.RegistryKey
         install = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS")
         install.SetValue("WorkAsServer", WorkAsServer)
+        install.Close()
     End Sub
 
     Private Function fReadParking() As Boolean
@@ -343,6 +361,8 @@ Public Class clsSMS
             Return True
         Catch
             Return True
+        Finally
+            If Not install Is Nothing AndAlso Not install Is Microsoft.Win32.Registry.LocalMachine Then install.Close()
         End Try
     End Function
 
@@ -350,6 +370,7 @@ Public Class clsSMS
         Dim install As Microsoft.Win32.RegistryKey
         install = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS")
         install.SetValue("SmsParking", Parking)
+        install.Close()
     End Sub
 
     Private Function fReadReadSmsPhoneMemory() As Boolean
@@ -364,6 +385,8 @@ Public Class clsSMS
             Return False
         Catch
             Return False
+        Finally
+            If Not install Is Nothing AndAlso Not install Is Microsoft.Win32.Registry.LocalMachine Then install.Close()
         End Try
     End Function
 
@@ -371,6 +394,7 @@ Public Class clsSMS
         Dim install As Microsoft.Win32.RegistryKey
         install = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Options")
         install.SetValue("ReadSmsPhoneMemory", ReadSmsPhoneMemory)
+        install.Close()
     End Sub
 
     Private Function fReadInternationalPhoneCode() As String
@@ -383,6 +407,8 @@ Public Class clsSMS
             Return ""
         Catch
             Return ""
+        Finally
+            If Not install Is Nothing AndAlso Not install Is Microsoft.Win32.Registry.LocalMachine Then install.Close()
         End Try
     End Function
 
@@ -390,6 +416,7 @@ Public Class clsSMS
         Dim install As Microsoft.Win32.RegistryKey
         install = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Options")
         install.SetValue("InternationalPhoneCode", InternationalPhoneCode)
+        install.Close()
     End Sub
 
     Private Function fReadInternetTimerCheck() As Integer
@@ -404,6 +431,8 @@ Public Class clsSMS
             Return 10000
         Catch
             Return 10000
+        Finally
+            If Not install Is Nothing AndAlso Not install Is Microsoft.Win32.Registry.LocalMachine Then install.Close()
         End Try
     End Function
 
