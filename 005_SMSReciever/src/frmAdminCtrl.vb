@@ -45,6 +45,8 @@ Public Class frmAdminCtrl
 			
 		Catch
 			txtAdminPhoneNo.Text = ""
+		Finally
+			If Not objRegKey Is Nothing Then objRegKey.Close()
 		End Try
 		
 	End Sub
@@ -63,6 +65,7 @@ Public Class frmAdminCtrl
 		objRegKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\" & "AdminCtrl")
 		
 		objRegKey.SetValue("PhoneNo", PrivateKey.Encrypt(txtAdminPhoneNo.Text))
+		objRegKey.Close()
 		
 	End Sub
 	
@@ -85,6 +88,8 @@ Public Class frmAdminCtrl
 			chkEnabled.Checked = PrivateKey.Decrypt(CStr(objRegKey.GetValue("Enabled")))
 		Catch
 			chkEnabled.Checked = False
+		Finally
+			If Not objRegKey Is Nothing Then objRegKey.Close()
 		End Try
 		
 	End Sub
@@ -102,6 +107,7 @@ Public Class frmAdminCtrl
 		' CStr of a Boolean gives "True" or "False", which is what ReadRegEnableAdmin expects
 		' after decrypting.
 		objRegKey.SetValue("Enabled", PrivateKey.Encrypt(CStr(chkEnabled.Checked)))
+		objRegKey.Close()
 		
 	End Sub
 	
@@ -444,7 +450,7 @@ Public Class frmAdminCtrl
 		Dim ResponeChange As MsgBoxResult
 		Dim myIndex As Integer
 		
-		If txtSmsStartText.Text = "" Or cboAction.Text = "" Then Exit Sub
+		If txtSmsStartText.Text = "" Or cboAction.Text = "" Or lvwAdminCtrl.SelectedItems.Count = 0 Then Exit Sub
 		
 		ResponeChange = MsgBox(LocRM.GetString("strAreYouSureToChange") & vbCr & LocRM.GetString("strSmsStartText") & _
 		 ":" & txtSmsStartText.Text & vbCr & LocRM.GetString("strAction") & ":" & cboAction.Text & "?", _
@@ -455,7 +461,7 @@ Public Class frmAdminCtrl
 			Case MsgBoxResult.Yes
 				
 				' Any failure moves on to the next statement. The connection close, RefreshData
-				' and the cursor reset still run, and the error is not logged.
+				' and the cursor reset still run, and the last error is shown and logged after the update.
 				On Error Resume Next
 				
 				Cursor.Current = Cursors.WaitCursor
@@ -467,9 +473,10 @@ Public Class frmAdminCtrl
 				dsAdminCtrl.Tables(0).Rows(myIndex).Item(1) = cboAction.SelectedIndex
 				
 				Dim UpdComm As OleDb.OleDbCommand = New OleDb.OleDbCommand( _
-				"UPDATE tblAdminControl  SET [Action] = " & cboAction.SelectedIndex & _
+				"UPDATE tblAdminControl  SET SmsStartText = ?, [Action] = " & cboAction.SelectedIndex & _
 				 " WHERE SmsStartText = ?", sqlConn)
 				UpdComm.Parameters.AddWithValue("@SmsStartText", txtSmsStartText.Text)
+				UpdComm.Parameters.AddWithValue("@OldSmsStartText", lvwAdminCtrl.Items(myIndex).Text)
 				
 				UpdComm.CommandType = CommandType.Text
 				aAdminCtrl.UpdateCommand = UpdComm
@@ -477,6 +484,10 @@ Public Class frmAdminCtrl
 				' Update the dataset
 				aAdminCtrl.Update(dsAdminCtrl)
 				
+				If Err.Number <> 0 Then
+					MsgBox(Err.Description, MsgBoxStyle.Critical, LocRM.GetString("strAdminCtrl"))
+					ErrorLogger("frmAdminCtrl_ChangeData", Err)
+				End If
 				' now close connection
 				sqlConn.Close()
 				
