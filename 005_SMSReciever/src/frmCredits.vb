@@ -45,6 +45,7 @@ Public Class frmCredits
             ' Catch falls back to the defaults.
             regKey = regKey.OpenSubKey("Software\PriroRio\SchoolSMS\Options")
             Dim objValue As Object = regKey.GetValue("Currency symbol")
+            regKey.Close()
             If Not objValue Is Nothing Then
                 Me.lblCurrency1.Text = CType(objValue, String)
                 Me.lblCurrency2.Text = CType(objValue, String)
@@ -55,6 +56,7 @@ Public Class frmCredits
         Catch
             Me.lblCurrency1.Text = "EUR"
             Me.lblCurrency2.Text = "EUR"
+            If Not regKey Is Nothing Then regKey.Close()
         End Try
 
     End Sub
@@ -66,6 +68,7 @@ Public Class frmCredits
         Try
             regKey = regKey.OpenSubKey("Software\PriroRio\SchoolSMS\Options")
             Dim objValue As Object = regKey.GetValue("Credit cost")
+            regKey.Close()
             If Not objValue Is Nothing Then
                 Me.lblCreditCost.Text = CType(objValue, String)
             Else
@@ -74,6 +77,7 @@ Public Class frmCredits
             End If
         Catch
             Me.lblCreditCost.Text = CType(0, String)
+            If Not regKey Is Nothing Then regKey.Close()
         End Try
 
     End Sub
@@ -233,9 +237,11 @@ Public Class frmCredits
 
         If Me.cboUser.Text.Length = 0 Or Me.nudCreditsAdd.Value = 0 Then Exit Sub
 
+        Dim trans As OleDbTransaction = Nothing
         Try
             ' An open failure is only logged. The update below then fails, and it is caught there.
             sqlConn.Open()
+            trans = sqlConn.BeginTransaction()
         Catch
             ErrorLogger("frmCredits_cboUser_btnAdd_Click", Microsoft.VisualBasic.Err)
         End Try
@@ -249,6 +255,7 @@ Public Class frmCredits
         cmdCreditsAdd.Parameters.AddWithValue("@Credits", Me.nudCreditsAdd.Value)
         cmdCreditsAdd.Parameters.AddWithValue("@TelNo", Me.cboUser.Text)
         cmdCreditsAdd.CommandType = CommandType.Text
+        cmdCreditsAdd.Transaction = trans
 
         Try
             cmdCreditsAdd.ExecuteNonQuery()
@@ -269,16 +276,19 @@ Public Class frmCredits
         cmdCreditsTrans.Parameters.AddWithValue("@Credits", Me.nudCreditsAdd.Value.ToString)
         cmdCreditsTrans.Parameters.AddWithValue("@Price", Me.lblCreditCost.Text)
         cmdCreditsTrans.CommandType = CommandType.Text
+        cmdCreditsTrans.Transaction = trans
 
         Try
             cmdCreditsTrans.ExecuteNonQuery()
         Catch ex As Exception
             cmdCreditsTrans.Cancel()
+            trans.Rollback()
             sqlConn.Close()
 
             ErrorLogger("frmCredits_btnAdd_Click", Microsoft.VisualBasic.Err)
             Exit Sub
         End Try
+        trans.Commit()
 
         'Populate ListView
         Dim lvItem As ListViewItem

@@ -103,7 +103,11 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Protected Overrides Function BeginDbTransaction(ByVal isolationLevel As IsolationLevel) As Common.DbTransaction
-            Throw New NotSupportedException()
+            Return New OleDbTransaction(Me, Live().BeginTransaction())
+        End Function
+
+        Public Shadows Function BeginTransaction() As OleDbTransaction
+            Return CType(BeginDbTransaction(IsolationLevel.Unspecified), OleDbTransaction)
         End Function
 
         Protected Overrides Function CreateDbCommand() As Common.DbCommand
@@ -150,6 +154,38 @@ Namespace Global.System.Data.OleDb
             End If
             Return If(_columns(table).ContainsKey(column), _columns(table)(column), "")
         End Function
+    End Class
+
+    ' Every command on the connection runs inside the SQLite transaction until Commit or Rollback.
+    Public NotInheritable Class OleDbTransaction
+        Inherits Common.DbTransaction
+        Private ReadOnly _connection As OleDbConnection
+        Private ReadOnly _sqlite As Global.Mono.Data.Sqlite.SqliteTransaction
+
+        Friend Sub New(ByVal connection As OleDbConnection, ByVal sqlite As Global.Mono.Data.Sqlite.SqliteTransaction)
+            _connection = connection
+            _sqlite = sqlite
+        End Sub
+
+        Public Overrides ReadOnly Property IsolationLevel As IsolationLevel
+            Get
+                Return _sqlite.IsolationLevel
+            End Get
+        End Property
+
+        Protected Overrides ReadOnly Property DbConnection As Common.DbConnection
+            Get
+                Return _connection
+            End Get
+        End Property
+
+        Public Overrides Sub Commit()
+            _sqlite.Commit()
+        End Sub
+
+        Public Overrides Sub Rollback()
+            _sqlite.Rollback()
+        End Sub
     End Class
 
     Public NotInheritable Class OleDbCommand
