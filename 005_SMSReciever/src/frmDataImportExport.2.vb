@@ -29,6 +29,8 @@ Partial Public Class frmDataImportExport
         ElseIf File.Exists(strAppDataDir & "\" & _
         txtExportFileName.Text & "_PN.txt") Or _
         File.Exists(strAppDataDir & "\" & _
+        txtExportFileName.Text & "_PNG.txt") Or _
+        File.Exists(strAppDataDir & "\" & _
         txtExportFileName.Text & "_RS.txt") Or _
         File.Exists(strAppDataDir & "\" & _
         txtExportFileName.Text & "_LOG.txt") Or _
@@ -263,8 +265,8 @@ Partial Public Class frmDataImportExport
         Dim strSeparator As String = "|"
 
         ' Any failing statement, such as a CInt, CBool or CDate on a field that does not convert,
-        ' is skipped and the parse continues. The variable keeps whatever value it held before
-        ' that statement.
+        ' is skipped and the parse continues. A record with such a field is not stored, except in
+        ' the phone numbers, where the field keeps its default (0 or False).
         On Error Resume Next
         ' The file-name suffix chooses how the file is parsed. "_PN.txt" is not contained in
         ' "_PNG.txt", so a groups file is never read as a numbers file.
@@ -286,6 +288,10 @@ Partial Public Class frmDataImportExport
             Dim bSMS2Many As Boolean
             Dim lCredits As Long
             While i < strTextFile.Length
+                intGroup = 0
+                bAuthorized = False
+                bSMS2Many = False
+                lCredits = 0
                 a = i + 1
                 ' InStr and Mid are 1-based. a is the first character of the field and i is the
                 ' "|" that ends it, so Mid(text, a, i - a) is the field without its separator.
@@ -341,6 +347,7 @@ Partial Public Class frmDataImportExport
             Dim index As Integer
             Dim sGroup As String
             While i < strTextFile.Length
+                Err.Clear()
                 a = i + 1
                 i = InStr(a, strTextFile, strSeparator)
                 index = CInt(Mid(strTextFile, a, i - a))
@@ -349,6 +356,8 @@ Partial Public Class frmDataImportExport
                 sGroup = Mid(strTextFile, a, i - a)
                 If i = Nothing Then
                     Exit While
+                ElseIf Err.Number <> 0 Then
+                    Err.Clear()
                 Else
                     UpdatePhoneNumberGroupsTXT(index, sGroup)
                     ProgressBar1.Value = i
@@ -407,6 +416,7 @@ Partial Public Class frmDataImportExport
             Dim datetime As String
             Dim reference As String
             While i < strTextFile.Length
+                Err.Clear()
                 a = i + 1
                 i = InStr(a, strTextFile, strSeparator)
                 type = Mid(strTextFile, a, i - a)
@@ -421,6 +431,8 @@ Partial Public Class frmDataImportExport
                 reference = Mid(strTextFile, a, i - a)
                 If i = Nothing Then
                     Exit While
+                ElseIf Err.Number <> 0 Then
+                    Err.Clear()
                 Else
                     UpdateLogTXT(type, status, datetime, reference)
                     ProgressBar1.Value = i
@@ -443,6 +455,7 @@ Partial Public Class frmDataImportExport
             Dim sAdminCtrl As String
             Dim iAdminCtrl As Short
             While i < strTextFile.Length
+                Err.Clear()
                 a = i + 1
                 i = InStr(a, strTextFile, strSeparator)
                 sAdminCtrl = Mid(strTextFile, a, i - a)
@@ -451,6 +464,8 @@ Partial Public Class frmDataImportExport
                 iAdminCtrl = CShort(Mid(strTextFile, a, i - a))
                 If i = Nothing Then
                     Exit While
+                ElseIf Err.Number <> 0 Then
+                    Err.Clear()
                 Else
                     UpdateAdminCtrlTXT(sAdminCtrl, iAdminCtrl)
                     ProgressBar1.Value = i
@@ -472,6 +487,7 @@ Partial Public Class frmDataImportExport
             Dim sUserCtrl As String
             Dim iUserCtrl As Short
             While i < strTextFile.Length
+                Err.Clear()
                 a = i + 1
                 i = InStr(a, strTextFile, strSeparator)
                 sUserCtrl = Mid(strTextFile, a, i - a)
@@ -480,6 +496,8 @@ Partial Public Class frmDataImportExport
                 iUserCtrl = CShort(Mid(strTextFile, a, i - a))
                 If i = Nothing Then
                     Exit While
+                ElseIf Err.Number <> 0 Then
+                    Err.Clear()
                 Else
                     UpdateUsersCtrlTXT(sUserCtrl, iUserCtrl)
                     ProgressBar1.Value = i
@@ -503,6 +521,7 @@ Partial Public Class frmDataImportExport
             Dim strSmsTimerNo As String
             Dim iSmsTimerFreq As Short
             While i < strTextFile.Length
+                Err.Clear()
                 a = i + 1
                 i = InStr(a, strTextFile, strSeparator)
                 ' The date text is converted with CDate under the current culture. A file exported
@@ -519,6 +538,8 @@ Partial Public Class frmDataImportExport
                 iSmsTimerFreq = CShort(Mid(strTextFile, a, i - a))
                 If i = Nothing Then
                     Exit While
+                ElseIf Err.Number <> 0 Then
+                    Err.Clear()
                 Else
                     UpdateSmsTimerTXT(dateSmsTimer, strSmsTimerMsg, strSmsTimerNo, iSmsTimerFreq)
                     ProgressBar1.Value = i
@@ -592,6 +613,7 @@ Partial Public Class frmDataImportExport
             End While
             ProgressBar1.Visible = False
         End If
+        rd.Close()
     End Sub
 #End Region
 
@@ -609,9 +631,9 @@ Partial Public Class frmDataImportExport
     ByVal boolSMS2Many As Boolean, _
     ByVal lngCredits As Long)
 
-        ' Errors are ignored here, so a failed insert gives no message to the caller. The parse
+        ' A failure is logged and the new row is taken back out of the in-memory table. The parse
         ' goes on with the next record.
-        On Error Resume Next
+        On Error GoTo ErrHandler
         ReplaceIfCharExists(strName)
         sqlConn.Open()
         Dim newRow As DataRow = dsTelNo.Tables.Item(0).NewRow
@@ -642,6 +664,11 @@ Partial Public Class frmDataImportExport
         adapterTelNo.InsertCommand = cmdInsert
         adapterTelNo.Update(dsTelNo)
         sqlConn.Close()
+        Exit Sub
+ErrHandler:
+        modErrorCatcher.ErrorLogger("frmDataImportExport_UpdatePhoneNumbersTXT", Err)
+        If newRow IsNot Nothing AndAlso newRow.RowState = DataRowState.Added Then dsTelNo.Tables.Item(0).Rows.Remove(newRow)
+        If sqlConn.State <> ConnectionState.Closed Then sqlConn.Close()
     End Sub
 
     ''' <summary>
@@ -649,7 +676,7 @@ Partial Public Class frmDataImportExport
     ''' pattern as the contacts.
     ''' </summary>
     Private Sub UpdatePhoneNumberGroupsTXT(ByVal index As Integer, ByVal sGroup As String)
-        On Error Resume Next
+        On Error GoTo ErrHandler
         ReplaceIfCharExists(sGroup)
         sqlConn.Open()
         Dim newRow As DataRow = dsTelNoGroup.Tables.Item(0).NewRow
@@ -665,6 +692,11 @@ Partial Public Class frmDataImportExport
         aTelNoGroup.InsertCommand = cmdInsert
         aTelNoGroup.Update(dsTelNoGroup)
         sqlConn.Close()
+        Exit Sub
+ErrHandler:
+        modErrorCatcher.ErrorLogger("frmDataImportExport_UpdatePhoneNumberGroupsTXT", Err)
+        If newRow IsNot Nothing AndAlso newRow.RowState = DataRowState.Added Then dsTelNoGroup.Tables.Item(0).Rows.Remove(newRow)
+        If sqlConn.State <> ConnectionState.Closed Then sqlConn.Close()
     End Sub
 
 #End Region
