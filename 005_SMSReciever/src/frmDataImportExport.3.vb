@@ -185,10 +185,11 @@ Partial Public Class frmDataImportExport
         End Try
     End Sub
     ''' <summary>
-    ''' Unlike the other handlers, this one has no Try block, so any failure here reaches the caller
+    ''' Unlike the other handlers, this one has no Catch, so any failure here reaches the caller
     ''' instead of the error log.
     ''' </summary>
     Private Sub UpdateCreditsTransTXT(ByVal strTelNo As String, ByVal strDateTime As String, ByVal strCredits As String, ByVal strPrice As String)
+        Try
         sqlConn.Open()
         'Add table row
         Dim CreditsTransRow As DataRow
@@ -208,7 +209,9 @@ Partial Public Class frmDataImportExport
         SQLcmd.CommandType = CommandType.Text
         aCreditsTrans.InsertCommand = SQLcmd
         aCreditsTrans.Update(dsCreditsTrans)
-        sqlConn.Close()
+        Finally
+            sqlConn.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Returns a copy with every apostrophe replaced by a space, for example "it's" becomes "it s".
@@ -236,6 +239,7 @@ Partial Public Class frmDataImportExport
         End If
         'Check if file name exists 
         If File.Exists(strAppDataDir & "\" & txtExportFileName.Text & "_PN.xml") Or _
+           File.Exists(strAppDataDir & "\" & txtExportFileName.Text & "_PNG.xml") Or _
            File.Exists(strAppDataDir & "\" & txtExportFileName.Text & "_RS.xml") Or _
            File.Exists(strAppDataDir & "\" & txtExportFileName.Text & "_LOG.xml") Or _
            File.Exists(strAppDataDir & "\" & txtExportFileName.Text & "_ACTRL.xml") Or _
@@ -310,9 +314,8 @@ Partial Public Class frmDataImportExport
             .Maximum = 100
             .Visible = True
         End With
-        ' On Error Resume Next means a failed read or insert is skipped silently and the next
-        ' suffix check still runs, so one bad file never stops the progress bar from reaching 100.
-        On Error Resume Next
+        ' A failed read stops the import before its data is stored, and the error is logged.
+        On Error GoTo ImportFailed
         ' Suffixes are matched anywhere in the path. "_PN.xml" does not match "x_PNG.xml", because
         ' ".xml" must follow "_PN" directly, so the two phone files stay apart.
         If InStr(strFilePath, "_PN.xml") > 0 Then
@@ -369,6 +372,10 @@ Partial Public Class frmDataImportExport
         End If
         'End Progress
         ProgressBar1.Value = 100
+        ProgressBar1.Visible = False
+        Exit Sub
+ImportFailed:
+        Call ErrorLogger("frmDataImportExport_ImportXml", Err)
         ProgressBar1.Visible = False
     End Sub
     Private Sub UpdatePhoneNumbersXML()
