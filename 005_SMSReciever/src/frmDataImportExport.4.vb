@@ -401,9 +401,13 @@ Partial Public Class frmDataImportExport
             ocmdSmsRs.Connection = sqlConn2
             ' Keeps the text up to two characters before "WHERE", which also drops the space in
             ' front of it. Example: for "SELECT a FROM t WHERE x", WHERE starts at 17 and Mid(...,
-            ' 1, 15) returns "SELECT a FROM t". The string must contain WHERE; otherwise intt is 0
-            ' and the length passed to Mid is -2.
-            ocmdSmsRs.CommandText = Mid(Me.DatabaseConnection.ConnectionString, 1, intt - 2)
+            ' 1, 15) returns "SELECT a FROM t". When the string contains no WHERE, intt is 0 and
+            ' the whole string is used.
+            If intt > 0 Then
+                ocmdSmsRs.CommandText = Mid(Me.DatabaseConnection.ConnectionString, 1, intt - 2)
+            Else
+                ocmdSmsRs.CommandText = Me.DatabaseConnection.ConnectionString
+            End If
         End If
         ocmdSmsRs.CommandType = CommandType.Text
         adapterSMSRS.SelectCommand = ocmdSmsRs
