@@ -25,6 +25,7 @@ Partial Public Class frmDataOptions
         ' rights to that hive.
         Dim key As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Options")
         key.SetValue("Currency symbol", txtCurrency.Text)
+        key.Close()
     End Sub
 
     Private Sub ReadCreditCost()
@@ -51,6 +52,7 @@ Partial Public Class frmDataOptions
         ' SetValue stores a Decimal as its string form, so ReadCreditCost gets text back and
         ' converts it when assigning.
         key.SetValue("Credit cost", nudCreditCost.Value)
+        key.Close()
     End Sub
 
     Private Sub WritteRegReportsTitles()
@@ -60,6 +62,7 @@ Partial Public Class frmDataOptions
         key.SetValue("Phone book title", txtTitlePN.Text)
         key.SetValue("SMS log title", txtTitleLog.Text)
         key.SetValue("SMS log chart title", txtTitleCharts.Text)
+        key.Close()
     End Sub
 
     Private Sub ReadRegReportsTitles()
@@ -73,6 +76,7 @@ Partial Public Class frmDataOptions
         Try
             key01 = key01.OpenSubKey("Software\PriroRio\SchoolSMS\Reports")
             value = key01.GetValue("Main title")
+            key01.Close()
             ' A missing value comes back as Nothing, which VB compares equal to an empty string,
             ' so it gets the default title too. A missing key makes GetValue throw, and the Catch
             ' sets the same default.
@@ -88,6 +92,7 @@ Partial Public Class frmDataOptions
         Try
             key02 = key02.OpenSubKey("Software\PriroRio\SchoolSMS\Reports")
             value = key02.GetValue("Receive Send title")
+            key02.Close()
             If value <> "" Then
                 txtTitleRS.Text = value
             Else
@@ -100,6 +105,7 @@ Partial Public Class frmDataOptions
         Try
             key03 = key03.OpenSubKey("Software\PriroRio\SchoolSMS\Reports")
             value = key03.GetValue("Phone book title")
+            key03.Close()
             If value <> "" Then
                 txtTitlePN.Text = value
             Else
@@ -112,6 +118,7 @@ Partial Public Class frmDataOptions
         Try
             key04 = key04.OpenSubKey("Software\PriroRio\SchoolSMS\Reports")
             value = key04.GetValue("SMS log title")
+            key04.Close()
             If value <> "" Then
                 txtTitleLog.Text = value
             Else
@@ -124,6 +131,7 @@ Partial Public Class frmDataOptions
         Try
             key05 = key05.OpenSubKey("Software\PriroRio\SchoolSMS\Reports")
             value = key05.GetValue("SMS log chart title")
+            key05.Close()
             If value <> "" Then
                 txtTitleCharts.Text = value
             Else
@@ -390,7 +398,11 @@ Partial Public Class frmDataOptions
             If oFileInfo.Length > 100000 Then
                 Exit Sub
             Else
-                SaveLogo(dialog.FileName)
+                Try
+                    SaveLogo(dialog.FileName)
+                Catch ex As Exception
+                    ErrorLogger("frmDataOptions_SetLogo", Err())
+                End Try
             End If
         End If
     End Sub
