@@ -26,6 +26,7 @@ Partial Public Class frmDataPN
             ' turns into the default title.
             regKey = regKey.OpenSubKey("Software\PriroRio\SchoolSMS\Reports")
             Dim regTestString As Object = regKey.GetValue("Main title")
+            regKey.Close()
             ' A missing value gives Nothing, which compares equal to "" and so also falls back to
             ' the default.
             If regTestString <> "" Then
@@ -40,6 +41,7 @@ Partial Public Class frmDataPN
         Try
             regKey2 = regKey2.OpenSubKey("Software\PriroRio\SchoolSMS\Reports")
             Dim regTestString As Object = regKey2.GetValue("Phone book title")
+            regKey2.Close()
             If regTestString <> "" Then
                 strTitlePhoneNumbers = CStr(regTestString)
             Else : strTitlePhoneNumbers = "(phone book)"
@@ -68,6 +70,7 @@ Partial Public Class frmDataPN
             ' OpenSubKey without a writable flag opens the key read-only.
             regKey = regKey.OpenSubKey("Software\PriroRio\SchoolSMS\Database\Import")
             Dim regTestString As Object = regKey.GetValue("Path")
+            regKey.Close()
             If regTestString <> "" Then
                 strExtDataPath = CStr(regTestString)
             Else : strExtDataPath = ""
@@ -81,6 +84,7 @@ Partial Public Class frmDataPN
         Try
             regKey1 = regKey1.OpenSubKey("Software\PriroRio\SchoolSMS\Database\Import")
             Dim regTestString As Object = regKey1.GetValue("Password")
+            regKey1.Close()
             If regTestString <> "" Then
                 strExtDataPass = PrivateKey.Decrypt(CStr(regTestString))
             Else : strExtDataPass = ""
@@ -93,6 +97,7 @@ Partial Public Class frmDataPN
         Try
             regKey2 = regKey2.OpenSubKey("Software\PriroRio\SchoolSMS\Database\Import")
             Dim regTestString As Object = regKey2.GetValue("ExtPNConnectionString")
+            regKey2.Close()
             If regTestString <> "" Then
                 strExtDataConn = CStr(regTestString)
             Else : strExtDataConn = ""
@@ -217,7 +222,7 @@ Partial Public Class frmDataPN
         End Try
 
         'Create command and adapter to retrieve the list of groups 
-        Dim cmdTableGroups As New OleDb.OleDbCommand("SELECT index,Group FROM tblSMSTelNoGroup", sqlConn)
+        Dim cmdTableGroups As New OleDb.OleDbCommand("SELECT [index],[Group] FROM tblSMSTelNoGroup", sqlConn)
         cmdTableGroups.CommandType = CommandType.Text
         adapterSMSPNgroup.SelectCommand = cmdTableGroups
 
@@ -447,7 +452,11 @@ Partial Public Class frmDataPN
         ' filtered result.
         myDataSet.Clear()
 
-        adapterSMSPN.Fill(myDataSet)
+        Try
+            adapterSMSPN.Fill(myDataSet)
+        Catch
+            ErrorLogger("frmDataPN_FilterData", Err)
+        End Try
 
         PopulatelvwSMSPN()
         lvwSMSPN.EndUpdate()
@@ -574,6 +583,10 @@ Partial Public Class frmDataPN
                 SQLDel.Parameters.AddWithValue("?", txtPhoneNo.Text)
                 adapterSMSPN.DeleteCommand = SQLDel
                 adapterSMSPN.Update(myDataSet)
+                If Err.Number <> 0 Then
+                    MsgBox(Err.Description, MsgBoxStyle.Exclamation, LocRM.GetString("strPnDel"))
+                    ErrorLogger("frmDataPN_DeleteData", Err)
+                End If
                 sqlConn.Close()
                 RefreshData()
             Case MsgBoxResult.No
@@ -631,6 +644,10 @@ Partial Public Class frmDataPN
                 SQLUpd.Parameters.AddWithValue("?", txtPhoneNo.Text)
                 adapterSMSPN.UpdateCommand = SQLUpd
                 adapterSMSPN.Update(myDataSet)
+                If Err.Number <> 0 Then
+                    MsgBox(Err.Description, MsgBoxStyle.Exclamation, LocRM.GetString("strPnChange"))
+                    ErrorLogger("frmDataPN_ChangeData", Err)
+                End If
                 sqlConn.Close()
                 RefreshData()
         End Select
