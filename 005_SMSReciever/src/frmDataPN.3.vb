@@ -70,10 +70,10 @@ Partial Public Class frmDataPN
         intGroupID = dsSMSPNgroup.Tables(0).Rows(intGroupIndex)("index")
         dsSMSPNgroup.Tables(0).Rows(intGroupIndex).Delete()
 
-        ' Rows are deleted by the name in txtGroup, not by index.
+        ' Rows are deleted by the selected group's index.
         Dim cmdDelete As New OleDb.OleDbCommand("DELETE FROM tblSMSTelNoGroup " & _
-            " WHERE [Group] = ?", sqlConn)
-        cmdDelete.Parameters.AddWithValue("@Group", txtGroup.Text)
+            " WHERE [index] = ?", sqlConn)
+        cmdDelete.Parameters.AddWithValue("@index", intGroupID)
         cmdDelete.CommandType = CommandType.Text
         adapterSMSPNgroup.DeleteCommand = cmdDelete
         adapterSMSPNgroup.Update(dsSMSPNgroup)
@@ -141,14 +141,14 @@ Partial Public Class frmDataPN
         ' AND {tblSMSTelNo.Credits} > 5.
         Dim strFilterPhone As String
         If txtFilterPhone.Text <> "" Then
-            strFilterPhone = "{tblSMSTelNo.TelNo} LIKE '*" & txtFilterPhone.Text & "*'"
+            strFilterPhone = "{tblSMSTelNo.TelNo} LIKE '*" & txtFilterPhone.Text.Replace("'", "''") & "*'"
         End If
         Dim strFilterName As String
         If txtFilterName.Text <> "" Then
             If txtFilterPhone.Text <> "" Then
-                strFilterName = " AND {tblSMSTelNo.Name} LIKE '*" & txtFilterName.Text & "*'"
+                strFilterName = " AND {tblSMSTelNo.Name} LIKE '*" & txtFilterName.Text.Replace("'", "''") & "*'"
             Else
-                strFilterName = "{tblSMSTelNo.Name} LIKE '*" & txtFilterName.Text & "*'"
+                strFilterName = "{tblSMSTelNo.Name} LIKE '*" & txtFilterName.Text.Replace("'", "''") & "*'"
             End If
         End If
         Dim strFilterCreditsCount As String
@@ -355,6 +355,11 @@ Partial Public Class frmDataPN
         Catch
             ErrorLogger("frmDataRS_btnReSync_Click_aExtData.Fill", Err)
         End Try
+        If resDataSet.Tables.Count = 0 Then
+            sqlConn.Close()
+            aExtData.Close()
+            Exit Sub
+        End If
         With pbResync
             .Value = 0
             .Maximum = resDataSet.Tables(0).Rows.Count
