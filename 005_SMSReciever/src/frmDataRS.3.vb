@@ -117,11 +117,11 @@ Partial Public Class frmDataRS
     Private Sub frmDataRS_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         Select Case e.KeyValue
             Case Keys.F2
-                AddData()
+                If DatabaseConnection.Type = 0 Then AddData()
             Case Keys.F3
-                DeleteData()
+                If DatabaseConnection.Type = 0 Then DeleteData()
             Case Keys.F4
-                ChangeData()
+                If DatabaseConnection.Type = 0 Then ChangeData()
             Case Keys.F5
                 RefreshData()
             Case Keys.F6
@@ -261,6 +261,7 @@ Partial Public Class frmDataRS
         ' Auto-format is switched off first, so loading a stored reply into txtSend does not
         ' re-pad or truncate it.
         chkAutoFormat.Checked = False
+        If lvwSMSRS.SelectedItems.Count = 0 Then Exit Sub
         Dim index As Int32 = lvwSMSRS.SelectedItems(0).Index
 
         ' SubItems 2 and 3 hold the receive and send texts, as laid out in PopulateLvwSMSRS.
@@ -469,6 +470,7 @@ Partial Public Class frmDataRS
                 ' InStr is 1-based and Select is 0-based, hence place - 1. The first "|" is
                 ' selected.
                 txtRecieve.Select(place - 1, 1)
+                e.Cancel = True
             End If
         Catch
             ErrorLogger("frmDataRS_txtRecieve_Validating", Err)
@@ -483,6 +485,7 @@ Partial Public Class frmDataRS
                 MsgBox(LocRM.GetString("strErrInUseChar") + Chr(13) + Chr(10) + LocRM.GetString("strReplaceChar"), MsgBoxStyle.Exclamation, LocRM.GetString("strError"))
                 txtSend.Focus()
                 txtSend.Select(place - 1, 1)
+                e.Cancel = True
             End If
         Catch
             ErrorLogger("frmDataRS_txtSend_Validating", Err)
@@ -542,7 +545,7 @@ Partial Public Class frmDataRS
         'Insert the correction if we need to (difference between what we need and what we actually receive from the service center)
 
         If FullText.Length > 70 + intCorrection Then
-            If FullText.Substring(70 + intCorrection, 1) <> " " Then 'If there is no space then find the first space before 70 chars
+            If FullText.Substring(70 + intCorrection, 1) <> " " And InStrRev(FullText, " ", 70 + intCorrection) > 0 Then 'If there is no space then find the first space before 70 chars
                 'Find where is the space for the 70th char of the first 70 word
                 Dim FirstPartLength As Int16 = InStrRev(FullText, " ", 70 + intCorrection)
                 Dim strBlank As String = Space(70 + intCorrection - FirstPartLength)
@@ -560,7 +563,7 @@ Partial Public Class frmDataRS
         ' This runs on FullText after the first insertion, so the 140 boundary is measured on the
         ' already padded text.
         If FullText.Length > 140 + intCorrection Then 'If anything after 140 and it is not a space then find where is the space befor the 140th char
-            If FullText.Substring(140 + intCorrection, 1) <> " " Then
+            If FullText.Substring(140 + intCorrection, 1) <> " " And InStrRev(FullText, " ", 140 + intCorrection) > 0 Then
                 Dim SecondPartLength As Int16 = InStrRev(FullText, " ", 140 + intCorrection)
                 Dim strBlank As String = Space(140 + intCorrection - SecondPartLength)
                 FullText = txtSend.Text.Insert(SecondPartLength, strBlank)
