@@ -30,6 +30,10 @@ Partial Public Class frmSMSReciever
         ReadRegSmsTimerEnabled()
     End Sub
 
+    Private Sub CloseSubKey(ByVal key As Microsoft.Win32.RegistryKey)
+        If key IsNot Nothing AndAlso key IsNot Registry.LocalMachine Then key.Close()
+    End Sub
+
     ''' <summary>
     ''' OpenSubKey returns Nothing for a missing key, so GetValue then throws and the Catch leaves
     ''' the timer disabled. An undecryptable or non-Boolean value ends the same way.
@@ -42,6 +46,8 @@ Partial Public Class frmSMSReciever
             boolTimerEnabled = CType(PrivateKey.Decrypt((myKey.GetValue("Enabled"))), Boolean)
         Catch
             boolTimerEnabled = False
+        Finally
+            CloseSubKey(myKey)
         End Try
     End Sub
 
@@ -57,6 +63,8 @@ Partial Public Class frmSMSReciever
             boolUserEnabled = CType(PrivateKey.Decrypt((myKey.GetValue("Enabled"))), Boolean)
         Catch
             boolUserEnabled = False
+        Finally
+            CloseSubKey(myKey)
         End Try
     End Sub
 
@@ -72,6 +80,8 @@ Partial Public Class frmSMSReciever
             strAdminPhone = PrivateKey.Decrypt((myKey.GetValue("PhoneNo")))
         Catch
             strAdminPhone = ""
+        Finally
+            CloseSubKey(myKey)
         End Try
     End Sub
 
@@ -83,6 +93,8 @@ Partial Public Class frmSMSReciever
             boolAdminEnabled = CType(PrivateKey.Decrypt((myKey.GetValue("Enabled"))), Boolean)
         Catch
             boolAdminEnabled = False
+        Finally
+            CloseSubKey(myKey)
         End Try
     End Sub
 
@@ -98,6 +110,8 @@ Partial Public Class frmSMSReciever
             sLang = myKey.GetValue("Language")
         Catch
             sLang = "en"
+        Finally
+            CloseSubKey(myKey)
         End Try
 
         ' With Option Compare Text, a missing value (Nothing) compares equal to "", so both a
@@ -177,6 +191,8 @@ Partial Public Class frmSMSReciever
             boolMoveToTray = CType(tmpData, Boolean)
         Catch
             boolMoveToTray = False
+        Finally
+            CloseSubKey(myKey)
         End Try
     End Sub
 
@@ -207,6 +223,8 @@ Partial Public Class frmSMSReciever
             End If
         Catch
             sMsgInfoText.DataNotFound = "Data Not found!"
+        Finally
+            CloseSubKey(myKey)
         End Try
 
         Try '
@@ -219,6 +237,8 @@ Partial Public Class frmSMSReciever
             End If
         Catch
             sMsgInfoText.AuthorizationFailure = "Authorization failure!"
+        Finally
+            CloseSubKey(myKey1)
         End Try
 
         Try '
@@ -232,6 +252,8 @@ Partial Public Class frmSMSReciever
             End If
         Catch
             sMsgInfoText.CreditsFailure = "No credits left!"
+        Finally
+            CloseSubKey(myKey2)
         End Try
 
         Try '
@@ -244,6 +266,8 @@ Partial Public Class frmSMSReciever
             End If
         Catch
             sMsgInfoText.UserNotRegistered = "User not registered!"
+        Finally
+            CloseSubKey(myKey3)
         End Try
 
     End Sub
@@ -275,6 +299,7 @@ Partial Public Class frmSMSReciever
                         End With
 
                         boolPhoneConnected = False
+                        ProgressBar1.Visible = False
                         Exit Sub
                     End If
 
@@ -425,6 +450,8 @@ Partial Public Class frmSMSReciever
         Catch
             ' Any exception is logged here, and the progress bar is still hidden below.
             ErrorLogger("frmSMSReceiver_PhoneConnect", Err)
+            btnConnect.Enabled = True
+            btnDisconnect.Enabled = (Mobile1.State <> 0)
         End Try
 
         With ProgressBar1
