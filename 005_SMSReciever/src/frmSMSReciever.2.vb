@@ -91,6 +91,7 @@ Partial Public Class frmSMSReciever
             ' check below sets English instead.
             regKey = regKey.OpenSubKey(("Software\PriroRio\SchoolSMS"))
             m_strLanguage = CStr(regKey.GetValue("Language"))
+            regKey.Close()
         Catch
             m_strLanguage = "en"
         End Try
