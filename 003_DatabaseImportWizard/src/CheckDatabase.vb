@@ -10,8 +10,8 @@ Public Class CheckDatabase
     Dim dsPNtest As New DataSet
 
     Private Sub CheckDatabase_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' As in CheckDatabase2, a failing statement is skipped, leaving the list empty or partly filled.
-        On Error Resume Next
+        ' As in CheckDatabase2, a failing open or query stops the load and the error is shown.
+        On Error GoTo LoadError
 
         If DataConn.ExtDatabasePassword = "" Then
             strConn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DataConn.ExtDatabasePath & ";Mode=ReadWrite"
@@ -39,6 +39,10 @@ Public Class CheckDatabase
         Next I
 
         sqlConn.Close()
+        Exit Sub
+
+LoadError:
+        MessageBox.Show(Err.Description)
     End Sub
 
     Private Sub btnBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBack.Click
