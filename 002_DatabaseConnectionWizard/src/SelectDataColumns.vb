@@ -15,16 +15,19 @@ Public Class SelectDataColumns
         End If
         Dim sqlConn As New OleDbConnection(strConn)
         sqlConn.Open()
+        Try
         Dim i, y As Integer
         For i = 0 To DataConn.DatatableList.Count - 1
-            Dim sqlDA As New OleDbDataAdapter(New OleDbCommand("SELECT * FROM " & DataConn.DatatableList(i), sqlConn))
+            Dim sqlDA As New OleDbDataAdapter(New OleDbCommand("SELECT * FROM [" & DataConn.DatatableList(i) & "]", sqlConn))
             Dim sqlDS As New DataSet
             sqlDA.Fill(sqlDS)
             For y = 0 To sqlDS.Tables(0).Columns.Count - 1
                 lvwDataColumns.Items.Add(DataConn.DatatableList(i) & "." & sqlDS.Tables(0).Columns(y).ColumnName).SubItems.Add(sqlDS.Tables(0).Columns(y).DataType.ToString)
             Next
         Next
-        sqlConn.Close()
+        Finally
+            sqlConn.Close()
+        End Try
     End Sub
 
     Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click

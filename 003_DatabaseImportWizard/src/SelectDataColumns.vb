@@ -34,7 +34,7 @@ Public Class SelectDataColumns
             sqlDA = New System.Data.OleDb.OleDbDataAdapter
             sqlDS = New System.Data.DataSet
             ' Fill loads every row, but only the column names and types are used.
-            sqlCmd = New System.Data.OleDb.OleDbCommand("SELECT * FROM " & DataConn.ExtDatatableList(i), sqlConn)
+            sqlCmd = New System.Data.OleDb.OleDbCommand("SELECT * FROM [" & DataConn.ExtDatatableList(i) & "]", sqlConn)
             sqlCmd.CommandType = Data.CommandType.Text
             sqlDA.SelectCommand = sqlCmd
 
