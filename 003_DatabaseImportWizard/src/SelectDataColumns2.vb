@@ -80,8 +80,7 @@ Public Class SelectDataColumns2
     End Sub
 
     ''' <summary>
-    ''' The query is built only when phone and send both have text; otherwise
-    ''' DataConn.RSConnectionString keeps its earlier value.
+    ''' The query is built and Finish opened only when phone and send both have text.
     ''' </summary>
     Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
         Dim i As Integer
@@ -107,6 +106,8 @@ Public Class SelectDataColumns2
                     DataConn.RSConnectionString = DataConn.RSConnectionString & " FROM " & txtJoinRS.Text
                 End If
             End If
+        Else
+            Exit Sub
         End If
         ' The form is hidden while Finish is open and closed once it returns.
         Me.Hide()
