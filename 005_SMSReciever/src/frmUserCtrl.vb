@@ -284,10 +284,11 @@ Public Class frmUserCtrl
                     dsUsersCtrl.Tables(0).Rows(intItemSelected).Item(0) = txtSmsStartText.Text
                     dsUsersCtrl.Tables(0).Rows(intItemSelected).Item(1) = cboAction.SelectedIndex
                     ' ----------- change data in db
-                    Dim cmdUpdate As New OleDbCommand("UPDATE tblUsersControl " & " SET [Action] = ? WHERE SmsStartText = ?", sqlConn)
-                    ' Action is added first because its placeholder comes first in the SQL.
-                    cmdUpdate.Parameters.AddWithValue("@Action", cboAction.SelectedIndex)
+                    Dim cmdUpdate As New OleDbCommand("UPDATE tblUsersControl " & " SET SmsStartText = ?, [Action] = ? WHERE SmsStartText = ?", sqlConn)
+                    ' Parameters follow their placeholders: the new text, the action, then the selected row's old text.
                     cmdUpdate.Parameters.AddWithValue("@SmsStartText", txtSmsStartText.Text)
+                    cmdUpdate.Parameters.AddWithValue("@Action", cboAction.SelectedIndex)
+                    cmdUpdate.Parameters.AddWithValue("@OldSmsStartText", lvwUserCtrl.Items(intItemSelected).Text)
                     cmdUpdate.CommandType = CommandType.Text
                     aUsersCtrl.UpdateCommand = cmdUpdate
                     aUsersCtrl.Update(dsUsersCtrl)
