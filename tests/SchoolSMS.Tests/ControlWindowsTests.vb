@@ -78,6 +78,7 @@ Public Class ControlWindowsTests
                                     a.lvwAdminCtrl.Focus()
                                     a.lvwAdminCtrl.Items(0).Selected = True
                                     example = a.lblExample.Text
+                                    a.txtSmsStartText.Text = "NEWANS"
                                     a.cboAction.SelectedIndex = 1
                                     Confirm(Sub() Press(f, "F4"))
                                     a.lvwAdminCtrl.Focus()
@@ -89,7 +90,7 @@ Public Class ControlWindowsTests
                                 End Sub
         main.btnAdminControl.PerformClick()
         main.Close()
-        Assert.Equal("ADDANS=1", Rules("tblAdminControl"))
+        Assert.Equal("NEWANS=1", Rules("tblAdminControl"))
         Assert.Equal("ADDANS" & Text("strExampleRStext") & vbCrLf & vbCrLf & Text("strExampleRSNew"), example)
         Assert.NotEqual("+38761000111", Reg("AdminCtrl", "PhoneNo"))
         Assert.Equal("+38761000111", Field(main, "strAdminPhone"))
@@ -111,6 +112,7 @@ Public Class ControlWindowsTests
                                    u.lvwUserCtrl.Items(1).Selected = True
                                    example = u.lblExample.Text
                                    u.lvwUserCtrl.Items(0).Selected = True
+                                   u.txtSmsStartText.Text = "SIGNUP"
                                    u.cboAction.SelectedIndex = 2
                                    Confirm(AddressOf u.btnChange.PerformClick)
                                    u.lvwUserCtrl.Items(1).Selected = True
@@ -120,7 +122,7 @@ Public Class ControlWindowsTests
                                End Sub
         main.btnUserControl.PerformClick()
         main.Close()
-        Assert.Equal("REG=2", Rules("tblUsersControl"))
+        Assert.Equal("SIGNUP=2", Rules("tblUsersControl"))
         Assert.Equal("UNREG_" & vbCrLf & vbCrLf & Text("strExamplePNDelete2"), example)
         Assert.True(CBool(Field(main, "boolUserEnabled")))
     End Sub

@@ -88,6 +88,18 @@ Public Class DataToolsTests
     End Sub
 
     <Fact>
+    Public Sub ATextImportGoesOnPastANumberAlreadyThereAndTakesNoValueFromTheRecordBefore()
+        Filled()
+        Directory.CreateDirectory(DataDir)
+        File.WriteAllText(Path.Combine(DataDir, "more_PN.txt"), "0701|Ann||5|True|False|7|0703|Cid||0|False|False|9|0704|Dan||0|False|False||")
+        Dim frm As frmDataImportExport = Open(Of frmDataImportExport)()
+        frm.ListBoxImport.SelectedItem = "more_PN.txt"
+        frm.btnImport.PerformClick()
+        frm.Close()
+        Assert.Equal("0703|9;0704|0", String.Join(";", TestDatabase.Query("SELECT TelNo,Credits FROM tblSMSTelNo WHERE TelNo > '0702' ORDER BY TelNo").Rows.Cast(Of DataRow).Select(Function(r) r(0) & "|" & r(1))))
+    End Sub
+
+    <Fact>
     Public Sub DeleteRemovesTheChosenFiles()
         Filled()
         Directory.CreateDirectory(DataDir)
