@@ -10,6 +10,7 @@ Public Class frmCompactRepair
             ' A missing key makes OpenSubKey return Nothing, so GetValue throws and the Catch
             ' falls back to "en". A missing value yields "", which the check below handles.
             strLanguage = CStr(regKey.GetValue("Language"))
+            regKey.Close()
         Catch ex As Exception
             strLanguage = "en"
         End Try

@@ -77,6 +77,7 @@ Partial Public Class frmDataOptions
         Try
             regKey = regKey.OpenSubKey("Software\PriroRio\SchoolSMS")
             strLanguage = regKey.GetValue("Language")
+            regKey.Close()
         Catch Ex As Exception
             strLanguage = "en"
         End Try
@@ -103,6 +104,7 @@ Partial Public Class frmDataOptions
             Case 2 ' sr-SP
                 regKey.SetValue("Language", "sr-SP-Latn")
         End Select
+        regKey.Close()
     End Sub
 
     Private Sub WritteRegStandardInfoSMS()
@@ -112,6 +114,7 @@ Partial Public Class frmDataOptions
         regKey.SetValue("Authorization failure", txtAuthorizationFailure.Text)
         regKey.SetValue("No credits left!", txtNoCreditsLeft.Text)
         regKey.SetValue("User not registered!", txtUserNotRegistered.Text)
+        regKey.Close()
     End Sub
     Private Sub ReadRegStandardInfoSMS()
         Dim regKey1 As RegistryKey = Registry.LocalMachine
@@ -123,6 +126,7 @@ Partial Public Class frmDataOptions
         Try
             regKey1 = regKey1.OpenSubKey("Software\PriroRio\SchoolSMS\Options\InfoSMS")
             Dim strDNF As Object = regKey1.GetValue("Data Not found")
+            regKey1.Close()
             If strDNF <> "" Then
                 txtDataNotFound.Text = strDNF
             Else
@@ -135,6 +139,7 @@ Partial Public Class frmDataOptions
         Try
             regKey2 = regKey2.OpenSubKey("Software\PriroRio\SchoolSMS\Options\InfoSMS")
             Dim straf As Object = regKey2.GetValue("Authorization failure")
+            regKey2.Close()
             If straf <> "" Then
                 txtAuthorizationFailure.Text = straf
             Else
@@ -147,6 +152,7 @@ Partial Public Class frmDataOptions
         Try
             regKey3 = regKey3.OpenSubKey("Software\PriroRio\SchoolSMS\Options\InfoSMS")
             Dim strncl As Object = regKey3.GetValue("No credits left!")
+            regKey3.Close()
             If strncl <> "" Then
                 txtNoCreditsLeft.Text = strncl
             Else
@@ -159,6 +165,7 @@ Partial Public Class frmDataOptions
         Try
             regKey4 = regKey4.OpenSubKey("Software\PriroRio\SchoolSMS\Options\InfoSMS")
             Dim strunr As Object = regKey4.GetValue("User not registered!")
+            regKey4.Close()
             If strunr <> "" Then
                 txtUserNotRegistered.Text = strunr
             Else
@@ -172,12 +179,14 @@ Partial Public Class frmDataOptions
     Private Sub WritteRegAutoStart()
         Dim regKey As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
         regKey.SetValue("SchoolSMS", strAppPath & "\School SMS.exe")
+        regKey.Close()
     End Sub
     Private Sub DeleteRegAutoStart()
         Try
             Dim regKey As RegistryKey = _
                 Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
             regKey.DeleteValue("SchoolSMS")
+            regKey.Close()
         Catch Ex As Exception
         End Try
     End Sub
@@ -187,6 +196,7 @@ Partial Public Class frmDataOptions
             regKey = regKey.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
             Dim objRes As Object
             objRes = regKey.GetValue("SchoolSMS")
+            regKey.Close()
             If objRes <> "" Then
                 chkAutoStart.Checked = True
             Else
@@ -200,6 +210,7 @@ Partial Public Class frmDataOptions
     Private Sub WritteRegConnectConn1()
         Dim regKey As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Options")
         regKey.SetValue("Auto connect Conn1", chkConnectConn1.Checked)
+        regKey.Close()
     End Sub
     Private Sub ReadRegConnectConn1()
         Dim regKey As RegistryKey = Registry.LocalMachine
@@ -208,6 +219,7 @@ Partial Public Class frmDataOptions
 
             Dim objRes As Object
             objRes = regKey.GetValue("Auto connect Conn1")
+            regKey.Close()
             chkConnectConn1.Checked = objRes
 
         Catch Ex As Exception
@@ -218,6 +230,7 @@ Partial Public Class frmDataOptions
     Private Sub WritteRegConnectConn2()
         Dim regKey As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Options")
         regKey.SetValue("Auto connect Conn2", chkConnectConn2.Checked)
+        regKey.Close()
     End Sub
     Private Sub ReadRegConnectConn2()
         Dim regKey As RegistryKey = Registry.LocalMachine
@@ -226,6 +239,7 @@ Partial Public Class frmDataOptions
 
             Dim objRes As Object
             objRes = regKey.GetValue("Auto connect Conn2")
+            regKey.Close()
             chkConnectConn2.Checked = objRes
 
         Catch Ex As Exception
@@ -236,6 +250,7 @@ Partial Public Class frmDataOptions
     Private Sub WritteRegMoveToTray()
         Dim regKey As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Options")
         regKey.SetValue("Auto move to tray", chkMoveToTray.Checked)
+        regKey.Close()
     End Sub
     Private Sub ReadRegMoveToTray()
         Dim regKey As RegistryKey = Registry.LocalMachine
@@ -244,6 +259,7 @@ Partial Public Class frmDataOptions
 
             Dim objRes As Object
             objRes = regKey.GetValue("Auto move to tray")
+            regKey.Close()
             chkMoveToTray.Checked = objRes
 
         Catch Ex As Exception
@@ -311,6 +327,7 @@ Partial Public Class frmDataOptions
         Try
             regKey = regKey.OpenSubKey("Software\PriroRio\SchoolSMS\Options")
             Dim objReadSmsPhoneMemory As Object = regKey.GetValue("ReadSmsPhoneMemory")
+            regKey.Close()
             If Not objReadSmsPhoneMemory Is Nothing Then
                 chkReadPhoneSms.Checked = objReadSmsPhoneMemory
             Else
@@ -323,6 +340,7 @@ Partial Public Class frmDataOptions
     Private Sub WritteReadSmsPhoneMemory()
         Dim regKey As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Options")
         regKey.SetValue("ReadSmsPhoneMemory", chkReadPhoneSms.Checked)
+        regKey.Close()
     End Sub
 
     Private Sub ReadInternationalPhoneCode()
@@ -330,6 +348,7 @@ Partial Public Class frmDataOptions
         Try
             regKey = regKey.OpenSubKey("Software\PriroRio\SchoolSMS\Options")
             Dim objIntPhoneCode As Object = regKey.GetValue("InternationalPhoneCode")
+            regKey.Close()
             If Not objIntPhoneCode Is Nothing Then
                 txtIntPhoneCode.Text = objIntPhoneCode
             Else
@@ -342,6 +361,7 @@ Partial Public Class frmDataOptions
     Private Sub WritteInternationalPhoneCode()
         Dim regKey As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Options")
         regKey.SetValue("InternationalPhoneCode", txtIntPhoneCode.Text)
+        regKey.Close()
     End Sub
 
     Private Sub ReadConn1PhoneAutoDelete()
@@ -351,6 +371,7 @@ Partial Public Class frmDataOptions
 
             Dim objDelete As Object
             objDelete = regKey.GetValue("PhoneAutoDelete")
+            regKey.Close()
             If Not objDelete Is Nothing Then
                 chkConn1PhoneAutoDelete.Checked = objDelete
             Else
@@ -364,6 +385,7 @@ Partial Public Class frmDataOptions
     Private Sub WritteConn1PhoneAutoDelete()
         Dim regKey As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Connection1")
         regKey.SetValue("PhoneAutoDelete", chkConn1PhoneAutoDelete.Checked)
+        regKey.Close()
     End Sub
 
     Private Sub ReadConn1PhoneWaitTime()
@@ -373,6 +395,7 @@ Partial Public Class frmDataOptions
 
             Dim objTimer As Object
             objTimer = regKey.GetValue("Phone connection wait time")
+            regKey.Close()
             If Not objTimer Is Nothing Then
                 nudConn1PhoneWaitTime.Value = objTimer
             Else
@@ -385,6 +408,7 @@ Partial Public Class frmDataOptions
     Private Sub WritteConn1PhoneWaitTime()
         Dim regKey As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Connection1")
         regKey.SetValue("Phone connection wait time", nudConn1PhoneWaitTime.Value)
+        regKey.Close()
     End Sub
 
     Private Sub ReadConn1PhoneTimerCheck()
@@ -394,6 +418,7 @@ Partial Public Class frmDataOptions
 
             Dim objTimer As Object
             objTimer = regKey.GetValue("Phone connection timer check")
+            regKey.Close()
             If Not objTimer Is Nothing Then
                 nudConn1PhoneTimerCheck.Value = objTimer / 1000
             Else
@@ -406,6 +431,7 @@ Partial Public Class frmDataOptions
     Private Sub WritteConn1PhoneTimerCheck()
         Dim regKey As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Connection1")
         regKey.SetValue("Phone connection timer check", nudConn1PhoneTimerCheck.Value * 1000)
+        regKey.Close()
     End Sub
 
     Private Sub ReadConn1PhoneParkingTimer()
@@ -415,6 +441,7 @@ Partial Public Class frmDataOptions
 
             Dim objTimer As Object
             objTimer = regKey.GetValue("SMS Parking timer")
+            regKey.Close()
             If Not objTimer Is Nothing Then
                 nudConn1PhoneParkingTimer.Value = objTimer / 1000
             Else
@@ -427,6 +454,7 @@ Partial Public Class frmDataOptions
     Private Sub WritteConn1PhoneParkingTimer()
         Dim regKey As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Connection1")
         regKey.SetValue("SMS Parking timer", nudConn1PhoneParkingTimer.Value * 1000)
+        regKey.Close()
     End Sub
 
     Private Sub ReadConn2PhoneAutoDelete()
@@ -436,6 +464,7 @@ Partial Public Class frmDataOptions
 
             Dim objDelete As Object
             objDelete = regKey.GetValue("PhoneAutoDelete")
+            regKey.Close()
             If Not objDelete Is Nothing Then
                 chkConn2PhoneAutoDelete.Checked = objDelete
             Else
@@ -449,6 +478,7 @@ Partial Public Class frmDataOptions
     Private Sub WritteConn2PhoneAutoDelete()
         Dim regKey As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Connection2")
         regKey.SetValue("PhoneAutoDelete", chkConn2PhoneAutoDelete.Checked)
+        regKey.Close()
     End Sub
 
     Private Sub ReadConn2PhoneWaitTime()
@@ -458,6 +488,7 @@ Partial Public Class frmDataOptions
 
             Dim objTimer As Object
             objTimer = regKey.GetValue("Phone connection wait time")
+            regKey.Close()
             If Not objTimer Is Nothing Then
                 nudConn2PhoneWaitTime.Value = objTimer
             Else
@@ -470,6 +501,7 @@ Partial Public Class frmDataOptions
     Private Sub WritteConn2PhoneWaitTime()
         Dim regKey As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Connection2")
         regKey.SetValue("Phone connection wait time", nudConn2PhoneWaitTime.Value)
+        regKey.Close()
     End Sub
 
     Private Sub ReadConn2PhoneTimerCheck()
@@ -479,6 +511,7 @@ Partial Public Class frmDataOptions
 
             Dim objTimer As Object
             objTimer = regKey.GetValue("Phone connection timer check")
+            regKey.Close()
             If Not objTimer Is Nothing Then
                 nudConn2PhoneTimerCheck.Value = objTimer / 1000
             Else
@@ -491,6 +524,7 @@ Partial Public Class frmDataOptions
     Private Sub WritteConn2PhoneTimerCheck()
         Dim regKey As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Connection2")
         regKey.SetValue("Phone connection timer check", nudConn2PhoneTimerCheck.Value * 1000)
+        regKey.Close()
     End Sub
 
     Private Sub ReadInternetTimerCheck()
@@ -500,6 +534,7 @@ Partial Public Class frmDataOptions
 
             Dim objTimer As Object
             objTimer = regKey.GetValue("Internet connection timer check")
+            regKey.Close()
             If Not objTimer Is Nothing Then
                 nudInternetTimerCheck.Value = objTimer / 1000
             Else
@@ -512,6 +547,7 @@ Partial Public Class frmDataOptions
     Private Sub WritteInternetTimerCheck()
         Dim regKey As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Options")
         regKey.SetValue("Internet connection timer check", nudInternetTimerCheck.Value * 1000)
+        regKey.Close()
     End Sub
 
     Private Sub ReadConn1MailTimerCheck()
@@ -521,6 +557,7 @@ Partial Public Class frmDataOptions
 
             Dim objTimer As Object
             objTimer = regKey.GetValue("Mail timer check")
+            regKey.Close()
             If Not objTimer Is Nothing Then
                 nudMailTimerCheck.Value = objTimer / 1000
             Else
@@ -533,6 +570,7 @@ Partial Public Class frmDataOptions
     Private Sub WritteConn1MailTimerCheck()
         Dim regKey As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\PriroRio\SchoolSMS\Connection1")
         regKey.SetValue("Mail timer check", nudMailTimerCheck.Value * 1000)
+        regKey.Close()
     End Sub
 
     Private Sub ReadCurrencySymbol()
@@ -542,6 +580,7 @@ Partial Public Class frmDataOptions
 
             Dim objCurrency As Object
             objCurrency = regKey.GetValue("Currency symbol")
+            regKey.Close()
             If Not objCurrency Is Nothing Then
                 txtCurrency.Text = objCurrency
             Else

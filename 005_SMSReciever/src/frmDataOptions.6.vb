@@ -34,6 +34,7 @@ Partial Public Class frmDataOptions
         Try
             key = key.OpenSubKey("Software\PriroRio\SchoolSMS\Options")
             intValue = key.GetValue("Credit cost")
+            key.Close()
             If intValue IsNot Nothing Then
                 ' Assigning converts the stored text to Decimal. Text that is not a number, or a
                 ' number outside the control's Minimum and Maximum, throws and lands in the Catch,

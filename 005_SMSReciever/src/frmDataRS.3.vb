@@ -22,6 +22,7 @@ Partial Public Class frmDataRS
             ' the Catch sets the default.
             objRegMain = objRegMain.OpenSubKey("Software\PriroRio\SchoolSMS\Reports")
             Dim o As Object = objRegMain.GetValue("Main title")
+            objRegMain.Close()
             ' A missing value comes back as Nothing, which compares equal to "" here, so it falls
             ' through to the default.
             If o <> "" Then
@@ -36,6 +37,7 @@ Partial Public Class frmDataRS
         Try
             objRegReceiveSend = objRegReceiveSend.OpenSubKey("Software\PriroRio\SchoolSMS\Reports")
             Dim o As Object = objRegReceiveSend.GetValue("Receive Send title")
+            objRegReceiveSend.Close()
             If o <> "" Then
                 strTitleReceiveSend = CStr(o)
             Else
@@ -55,6 +57,7 @@ Partial Public Class frmDataRS
         Try
             objRegPath = objRegPath.OpenSubKey("Software\PriroRio\SchoolSMS\Database\Import")
             Dim o As Object = objRegPath.GetValue("Path")
+            objRegPath.Close()
             If o <> "" Then
                 strExtDataPath = CStr(o)
             Else
@@ -66,6 +69,7 @@ Partial Public Class frmDataRS
         Try
             objRegPassword = objRegPassword.OpenSubKey("Software\PriroRio\SchoolSMS\Database\Import")
             Dim o As Object = objRegPassword.GetValue("Password")
+            objRegPassword.Close()
             If o <> "" Then
                 strExtDataPass = PrivateKey.Decrypt(CStr(o))
             Else
@@ -77,6 +81,7 @@ Partial Public Class frmDataRS
         Try
             objRegConn = objRegConn.OpenSubKey("Software\PriroRio\SchoolSMS\Database\Import")
             Dim o As Object = objRegConn.GetValue("ExtRSConnectionString")
+            objRegConn.Close()
             If o <> "" Then
                 strExtDataConn = CStr(o)
             Else
@@ -94,6 +99,7 @@ Partial Public Class frmDataRS
             'Open saved registry
             objRegRead = objRegRead.OpenSubKey("Software\PriroRio\SchoolSMS\Options")
             Dim o As Object = objRegRead.GetValue("SendTextCorrection")
+            objRegRead.Close()
             ' CInt(Nothing) gives 0. A stored value outside numCorrection's Minimum..Maximum makes
             ' the Value setter throw, and the Catch resets it to 0.
             numCorrection.Value = CInt(o)
@@ -108,6 +114,7 @@ Partial Public Class frmDataRS
         ' numCorrection.Value is a Decimal, which SetValue stores as a string value.
         ' ReadRegSendTextCorrection turns it back into a number with CInt.
         objRegWrite.SetValue("SendTextCorrection", numCorrection.Value)
+        objRegWrite.Close()
     End Sub
 
     Private Sub txtRecieve_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtRecieve.KeyUp

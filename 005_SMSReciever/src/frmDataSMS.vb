@@ -45,6 +45,7 @@ Public Class frmDataSMS
 			' default without resetting the others.
 			regReports = regReports.OpenSubKey("Software\PriroRio\SchoolSMS\Reports")
 			tmpVal = regReports.GetValue("Main title")
+			regReports.Close()
 
 			' A missing value returns Nothing, which compares equal to "" here, so the default
 			' title is used.
@@ -60,6 +61,7 @@ Public Class frmDataSMS
 		Try
 			regSmsLog = regSmsLog.OpenSubKey("Software\PriroRio\SchoolSMS\Reports")
 			tmpVal = regSmsLog.GetValue("SMS log title")
+			regSmsLog.Close()
 
 			If tmpVal <> "" Then
 				strTitleSmsLog = CType(tmpVal, String)
@@ -73,6 +75,7 @@ Public Class frmDataSMS
 		Try
 			regSmsCharts = regSmsCharts.OpenSubKey("Software\PriroRio\SchoolSMS\Reports")
 			tmpVal = regSmsCharts.GetValue("SMS log chart title")
+			regSmsCharts.Close()
 
 			If tmpVal <> "" Then
 				strTitleSmsCharts = CType(tmpVal, String)
@@ -503,6 +506,7 @@ Public Class frmDataSMS
 			' If the key is missing, the exception leads to English charts.
 			regLanguage = regLanguage.OpenSubKey("Software\PriroRio\SchoolSMS")
 			strXMLlang = CType(regLanguage.GetValue("Language"), String)
+			regLanguage.Close()
 		Catch
 			strXMLlang = "en" 'Set to default language: English
 		End Try

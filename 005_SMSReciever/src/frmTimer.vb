@@ -31,6 +31,8 @@ Public Class frmTimer
             Me.chkEnabled.Checked = CBool(PrivateKey.Decrypt(CStr(HKM.GetValue("Enabled"))))
         Catch
             Me.chkEnabled.Checked = False
+        Finally
+            If Not HKM Is Nothing AndAlso Not HKM Is Registry.LocalMachine Then HKM.Close()
         End Try
     End Sub
     '---------------------------------------------------------------------------------------------------------------
@@ -46,6 +48,7 @@ Public Class frmTimer
         ' CStr of a Boolean gives "True" or "False", which CBool in ReadRegEnableTimer parses
         ' back.
         HKM.SetValue("Enabled", PrivateKey.Encrypt(CStr(Me.chkEnabled.Checked)))
+        HKM.Close()
     End Sub
     '---------------------------------------------------------------------------------------------------------------
     '---------------------------------------------------------------------------------------------------------------

@@ -37,6 +37,8 @@ Public Class frmUserCtrl
             chkEnabled.Checked = CBool(PrivateKey.Decrypt(CStr(rkSubKey.GetValue("Enabled"))))
         Catch
             chkEnabled.Checked = False
+        Finally
+            If Not rkSubKey Is Nothing Then rkSubKey.Close()
         End Try
 
     End Sub
@@ -55,6 +57,7 @@ Public Class frmUserCtrl
         ' CStr of a Boolean gives "True" or "False", which CBool in ReadRegEnableUsers turns back.
         strCrypted = PrivateKey.Encrypt(CStr(chkEnabled.Checked))
         rkSubKey.SetValue("Enabled", strCrypted)
+        rkSubKey.Close()
 
     End Sub
 
