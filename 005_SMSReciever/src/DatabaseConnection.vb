@@ -97,7 +97,7 @@ Public Class DatabaseConnection
 		Catch
 			Return Application.StartupPath & "\Database.mdb"
 		Finally
-			If RegKey IsNot Nothing AndAlso RegKey IsNot Registry.LocalMachine Then RegKey.Close()
+			CloseKey(RegKey)
 		End Try
 	End Function
 
@@ -110,7 +110,7 @@ Public Class DatabaseConnection
 		Catch
 			Return "SELECT tblSMSRS.TelNo AS Phone,tblSMSRS.SMSRecieve AS Receive,tblSMSRS.SMSSend AS Send FROM (tblSMSTelNo INNER JOIN tblSMSRS ON tblSMSTelNo.TelNo = tblSMSRS.TelNo) WHERE (tblSMSRS.TelNo = @TelNo)"
 		Finally
-			If RegKey IsNot Nothing AndAlso RegKey IsNot Registry.LocalMachine Then RegKey.Close()
+			CloseKey(RegKey)
 		End Try
 	End Function
 
@@ -123,7 +123,7 @@ Public Class DatabaseConnection
 		Catch
 			Return "SMSRecieve"
 		Finally
-			If RegKey IsNot Nothing AndAlso RegKey IsNot Registry.LocalMachine Then RegKey.Close()
+			CloseKey(RegKey)
 		End Try
 	End Function
 
@@ -136,7 +136,7 @@ Public Class DatabaseConnection
 		Catch
 			Return "TelNo"
 		Finally
-			If RegKey IsNot Nothing AndAlso RegKey IsNot Registry.LocalMachine Then RegKey.Close()
+			CloseKey(RegKey)
 		End Try
 	End Function
 
@@ -151,7 +151,7 @@ Public Class DatabaseConnection
 		Catch
 			Return 0
 		Finally
-			If RegKey IsNot Nothing AndAlso RegKey IsNot Registry.LocalMachine Then RegKey.Close()
+			CloseKey(RegKey)
 		End Try
 	End Function
 
@@ -167,7 +167,7 @@ Public Class DatabaseConnection
 		Catch
 			Return ""
 		Finally
-			If RegKey IsNot Nothing AndAlso RegKey IsNot Registry.LocalMachine Then RegKey.Close()
+			CloseKey(RegKey)
 		End Try
 	End Function
 

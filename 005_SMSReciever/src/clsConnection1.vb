@@ -590,10 +590,6 @@ Public Class clsConnection1
     End Property
 #End Region
 
-    Private Sub CloseKey(ByVal Key As RegistryKey)
-        If Not Key Is Nothing AndAlso Not Key Is Registry.LocalMachine Then Key.Close()
-    End Sub
-
     Public Sub New()
         m_Connected = False
         ' Each reader catches its own failures, so construction does not fail on missing keys. It

@@ -221,7 +221,7 @@ Public Class clsConnection2
 		Catch
 			Return 1
 		Finally
-			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
+			CloseKey(RegKey)
 		End Try
 	End Function
 	''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
@@ -252,7 +252,7 @@ Public Class clsConnection2
 		Catch
 			Return SMSConnectionMode.SMSC
 		Finally
-			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
+			CloseKey(RegKey)
 		End Try
 	End Function
 
@@ -282,7 +282,7 @@ Public Class clsConnection2
 		Catch
 			Return SMSConnWorkAs.SenderSMSCClickatell
 		Finally
-			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
+			CloseKey(RegKey)
 		End Try
 	End Function
 
@@ -308,7 +308,7 @@ Public Class clsConnection2
 		Catch
 			AutoConnect = False
 		Finally
-			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
+			CloseKey(RegKey)
 		End Try
 		Return AutoConnect
 	End Function
@@ -335,7 +335,7 @@ Public Class clsConnection2
 		Catch
 			Return ""
 		Finally
-			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
+			CloseKey(RegKey)
 		End Try
 	End Function
 
@@ -358,7 +358,7 @@ Public Class clsConnection2
 		Catch
 			Return ""
 		Finally
-			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
+			CloseKey(RegKey)
 		End Try
 	End Function
 
@@ -381,7 +381,7 @@ Public Class clsConnection2
 		Catch
 			Return ""
 		Finally
-			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
+			CloseKey(RegKey)
 		End Try
 	End Function
 
@@ -404,7 +404,7 @@ Public Class clsConnection2
 		Catch
 			Return ""
 		Finally
-			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
+			CloseKey(RegKey)
 		End Try
 	End Function
 
@@ -432,7 +432,7 @@ Public Class clsConnection2
 		Catch
 			Return ""
 		Finally
-			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
+			CloseKey(RegKey)
 		End Try
 	End Function
 
@@ -455,7 +455,7 @@ Public Class clsConnection2
 		Catch
 			Return ""
 		Finally
-			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
+			CloseKey(RegKey)
 		End Try
 	End Function
 
@@ -478,7 +478,7 @@ Public Class clsConnection2
 		Catch
 			Return ""
 		Finally
-			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
+			CloseKey(RegKey)
 		End Try
 	End Function
 
@@ -501,7 +501,7 @@ Public Class clsConnection2
 		Catch
 			Return ""
 		Finally
-			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
+			CloseKey(RegKey)
 		End Try
 	End Function
 
@@ -516,7 +516,7 @@ Public Class clsConnection2
 		Catch
 			Return True
 		Finally
-			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
+			CloseKey(RegKey)
 		End Try
 	End Function
 
@@ -535,7 +535,7 @@ Public Class clsConnection2
 		Catch
 			Return 10
 		Finally
-			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
+			CloseKey(RegKey)
 		End Try
 	End Function
 
@@ -555,7 +555,7 @@ Public Class clsConnection2
 		Catch
 			Return 5
 		Finally
-			If Not RegKey Is Nothing AndAlso Not RegKey Is Registry.LocalMachine Then RegKey.Close()
+			CloseKey(RegKey)
 		End Try
 	End Function
 #End Region

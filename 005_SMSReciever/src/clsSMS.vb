@@ -221,7 +221,7 @@ Public Class clsSMS
         Catch
             Return SMSAction.SendTextMessage
         Finally
-            If Not install Is Nothing AndAlso Not install Is Microsoft.Win32.Registry.LocalMachine Then install.Close()
+            CloseKey(install)
         End Try
 
     End Function
@@ -237,7 +237,7 @@ Public Class clsSMS
         Catch
             Return SMSSendType.Allways
         Finally
-            If Not install Is Nothing AndAlso Not install Is Microsoft.Win32.Registry.LocalMachine Then install.Close()
+            CloseKey(install)
         End Try
 
     End Function
@@ -268,7 +268,7 @@ Public Class clsSMS
         Catch
             Return False
         Finally
-            If Not install Is Nothing AndAlso Not install Is Microsoft.Win32.Registry.LocalMachine Then install.Close()
+            CloseKey(install)
         End Try
     End Function
 
@@ -289,7 +289,7 @@ Public Class clsSMS
         Catch
             Return False
         Finally
-            If Not install Is Nothing AndAlso Not install Is Microsoft.Win32.Registry.LocalMachine Then install.Close()
+            CloseKey(install)
         End Try
     End Function
 
@@ -313,7 +313,7 @@ Public Class clsSMS
         Catch
             Return 255
         Finally
-            If Not install Is Nothing AndAlso Not install Is Microsoft.Win32.Registry.LocalMachine Then install.Close()
+            CloseKey(install)
         End Try
     End Function
 
@@ -339,7 +339,7 @@ Public Class clsSMS
         Catch
             Return True
         Finally
-            If Not install Is Nothing AndAlso Not install Is Microsoft.Win32.Registry.LocalMachine Then install.Close()
+            CloseKey(install)
         End Try
     End Function
 
@@ -362,7 +362,7 @@ Public Class clsSMS
         Catch
             Return True
         Finally
-            If Not install Is Nothing AndAlso Not install Is Microsoft.Win32.Registry.LocalMachine Then install.Close()
+            CloseKey(install)
         End Try
     End Function
 
@@ -386,7 +386,7 @@ Public Class clsSMS
         Catch
             Return False
         Finally
-            If Not install Is Nothing AndAlso Not install Is Microsoft.Win32.Registry.LocalMachine Then install.Close()
+            CloseKey(install)
         End Try
     End Function
 
@@ -408,7 +408,7 @@ Public Class clsSMS
         Catch
             Return ""
         Finally
-            If Not install Is Nothing AndAlso Not install Is Microsoft.Win32.Registry.LocalMachine Then install.Close()
+            CloseKey(install)
         End Try
     End Function
 
@@ -432,7 +432,7 @@ Public Class clsSMS
         Catch
             Return 10000
         Finally
-            If Not install Is Nothing AndAlso Not install Is Microsoft.Win32.Registry.LocalMachine Then install.Close()
+            CloseKey(install)
         End Try
     End Function
 

@@ -46,7 +46,7 @@ Public Class frmAdminCtrl
 		Catch
 			txtAdminPhoneNo.Text = ""
 		Finally
-			If Not objRegKey Is Nothing Then objRegKey.Close()
+			CloseKey(objRegKey)
 		End Try
 		
 	End Sub
@@ -89,7 +89,7 @@ Public Class frmAdminCtrl
 		Catch
 			chkEnabled.Checked = False
 		Finally
-			If Not objRegKey Is Nothing Then objRegKey.Close()
+			CloseKey(objRegKey)
 		End Try
 		
 	End Sub

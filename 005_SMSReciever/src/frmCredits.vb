@@ -56,7 +56,7 @@ Public Class frmCredits
         Catch
             Me.lblCurrency1.Text = "EUR"
             Me.lblCurrency2.Text = "EUR"
-            If Not regKey Is Nothing Then regKey.Close()
+            CloseKey(regKey)
         End Try
 
     End Sub
@@ -77,7 +77,7 @@ Public Class frmCredits
             End If
         Catch
             Me.lblCreditCost.Text = CType(0, String)
-            If Not regKey Is Nothing Then regKey.Close()
+            CloseKey(regKey)
         End Try
 
     End Sub

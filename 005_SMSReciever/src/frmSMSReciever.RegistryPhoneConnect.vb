@@ -30,10 +30,6 @@ Partial Public Class frmSMSReciever
         ReadRegSmsTimerEnabled()
     End Sub
 
-    Private Sub CloseSubKey(ByVal key As Microsoft.Win32.RegistryKey)
-        If key IsNot Nothing AndAlso key IsNot Registry.LocalMachine Then key.Close()
-    End Sub
-
     ''' <summary>
     ''' OpenSubKey returns Nothing for a missing key, so GetValue then throws and the Catch leaves
     ''' the timer disabled. An undecryptable or non-Boolean value ends the same way.
@@ -47,7 +43,7 @@ Partial Public Class frmSMSReciever
         Catch
             boolTimerEnabled = False
         Finally
-            CloseSubKey(myKey)
+            CloseKey(myKey)
         End Try
     End Sub
 
@@ -64,7 +60,7 @@ Partial Public Class frmSMSReciever
         Catch
             boolUserEnabled = False
         Finally
-            CloseSubKey(myKey)
+            CloseKey(myKey)
         End Try
     End Sub
 
@@ -81,7 +77,7 @@ Partial Public Class frmSMSReciever
         Catch
             strAdminPhone = ""
         Finally
-            CloseSubKey(myKey)
+            CloseKey(myKey)
         End Try
     End Sub
 
@@ -94,7 +90,7 @@ Partial Public Class frmSMSReciever
         Catch
             boolAdminEnabled = False
         Finally
-            CloseSubKey(myKey)
+            CloseKey(myKey)
         End Try
     End Sub
 
@@ -111,7 +107,7 @@ Partial Public Class frmSMSReciever
         Catch
             sLang = "en"
         Finally
-            CloseSubKey(myKey)
+            CloseKey(myKey)
         End Try
 
         ' With Option Compare Text, a missing value (Nothing) compares equal to "", so both a
@@ -192,7 +188,7 @@ Partial Public Class frmSMSReciever
         Catch
             boolMoveToTray = False
         Finally
-            CloseSubKey(myKey)
+            CloseKey(myKey)
         End Try
     End Sub
 
@@ -224,7 +220,7 @@ Partial Public Class frmSMSReciever
         Catch
             sMsgInfoText.DataNotFound = "Data Not found!"
         Finally
-            CloseSubKey(myKey)
+            CloseKey(myKey)
         End Try
 
         Try '
@@ -238,7 +234,7 @@ Partial Public Class frmSMSReciever
         Catch
             sMsgInfoText.AuthorizationFailure = "Authorization failure!"
         Finally
-            CloseSubKey(myKey1)
+            CloseKey(myKey1)
         End Try
 
         Try '
@@ -253,7 +249,7 @@ Partial Public Class frmSMSReciever
         Catch
             sMsgInfoText.CreditsFailure = "No credits left!"
         Finally
-            CloseSubKey(myKey2)
+            CloseKey(myKey2)
         End Try
 
         Try '
@@ -267,7 +263,7 @@ Partial Public Class frmSMSReciever
         Catch
             sMsgInfoText.UserNotRegistered = "User not registered!"
         Finally
-            CloseSubKey(myKey3)
+            CloseKey(myKey3)
         End Try
 
     End Sub

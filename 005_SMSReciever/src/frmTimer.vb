@@ -32,7 +32,7 @@ Public Class frmTimer
         Catch
             Me.chkEnabled.Checked = False
         Finally
-            If Not HKM Is Nothing AndAlso Not HKM Is Registry.LocalMachine Then HKM.Close()
+            CloseKey(HKM)
         End Try
     End Sub
     '---------------------------------------------------------------------------------------------------------------

@@ -38,7 +38,7 @@ Public Class frmUserCtrl
         Catch
             chkEnabled.Checked = False
         Finally
-            If Not rkSubKey Is Nothing Then rkSubKey.Close()
+            CloseKey(rkSubKey)
         End Try
 
     End Sub
