@@ -45,8 +45,9 @@ Partial Public Class frmDataOptions
             If txtUserName.Text = "" Or txtPassword.Text = "" Then
                 MsgBox(LocRM.GetString("strInputAllInfo") & Chr(13) & Chr(10) & LocRM.GetString("strAppUnprotected"), MsgBoxStyle.Information, LocRM.GetString("strPassFailure"))
                 DeleteRegPassProtection()
+            Else
+                WritteRegPassProtection()
             End If
-            WritteRegPassProtection()
         Else
             DeleteRegPassProtection()
         End If
@@ -270,7 +271,7 @@ Partial Public Class frmDataOptions
     Private Sub WritteRegPassProtection()
         Dim regKey As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\Microsoft\.NETFramework\PP")
         regKey.SetValue("Su", txtUserName.Text)
-        regKey.SetValue("Sp", txtPassword.Text)
+        regKey.SetValue("Sp", PrivateKey.Encrypt(txtPassword.Text))
     End Sub
     Private Sub DeleteRegPassProtection()
         Try
@@ -308,7 +309,7 @@ Partial Public Class frmDataOptions
             regKey2 = regKey2.OpenSubKey("Software\Microsoft\.NETFramework\PP")
             Dim objSp As Object = regKey2.GetValue("Sp")
             If objSp <> "" Then
-                txtPassword.Text = objSp
+                txtPassword.Text = PrivateKey.Decrypt(objSp)
                 chkPassProtection.Checked = True
             Else
                 txtUserName.Text = ""

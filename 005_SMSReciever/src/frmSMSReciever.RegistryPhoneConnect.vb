@@ -161,7 +161,7 @@ Partial Public Class frmSMSReciever
             myKey1 = myKey1.OpenSubKey("Software\Microsoft\.NETFramework\PP")
             tmpDataPassword = myKey1.GetValue("Sp")
             If tmpDataPassword <> "" Then
-                strPassPassword = tmpDataPassword
+                strPassPassword = PrivateKey.Decrypt(tmpDataPassword)
                 boolPasswordProtected = True
             Else
                 boolPasswordProtected = False

@@ -129,7 +129,7 @@ Public Class ControlWindowsTests
 
     <Fact>
     Public Sub TheTraysOpenItemsOpenTheirWindowsAfterThePassword()
-        SetPP("Su", "admin", "Sp", "secret")
+        SetPP("Su", "admin", "Sp", PrivateKey.Encrypt("secret"))
         Registry.LocalMachine.CreateSubKey(Key & "Options").SetValue("Auto move to tray", True)
         Try
             Dim main As frmSMSReciever = StartMain()

@@ -251,9 +251,12 @@ Public Class DataToolsTests
         opt.chkMoveToTray.Checked = False
         opt.chkPassProtection.Checked = True
         opt.txtUserName.Text = "head"
+        Answering(DialogResult.OK, AddressOf opt.btnSave.PerformClick)
+        Assert.Null(Registry.LocalMachine.OpenSubKey(PP).GetValue("Su"))
         opt.txtPassword.Text = "pw8"
         opt.btnSave.PerformClick()
         opt.Close()
+        Assert.Equal("pw8", PPValue("Sp"))
         Registry.LocalMachine.OpenSubKey(PP).Flush()
         Using p As Process = StartProgram()
             Try

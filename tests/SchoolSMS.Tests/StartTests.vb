@@ -23,7 +23,7 @@ Public Class StartTests
     <Fact>
     Public Sub AWrongPasswordEndsTheProgram()
         NewTrial()
-        SetPP("Su", "admin", "Sp", "secret")
+        SetPP("Su", "admin", "Sp", PrivateKey.Encrypt("secret"))
         Using p As Process = StartProgram()
             Try
                 Answer("School SMS - Password", "=admin", "Tab", "=wrong", "Return")
