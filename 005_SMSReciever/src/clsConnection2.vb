@@ -365,7 +365,7 @@ Public Class clsConnection2
 	Private Sub WritteSmscPassword(ByVal Password As String)
 		Dim RegKey As RegistryKey = Registry.LocalMachine
 		RegKey = RegKey.CreateSubKey("Software\PriroRio\SchoolSMS\SMScInfo")
-		RegKey.SetValue("Password", Password)
+		RegKey.SetValue("Password", PrivateKey.Encrypt(Password))
 		RegKey.Close()
 	End Sub
 	Private Function fReadSmscPassword() As String
@@ -374,7 +374,7 @@ Public Class clsConnection2
 			RegKey = RegKey.OpenSubKey("Software\PriroRio\SchoolSMS\SMScInfo")
 			Dim objPassword As Object = RegKey.GetValue("Password")
 			If objPassword <> "" Then
-				Return CType(objPassword, String)
+				Return PrivateKey.Decrypt(CType(objPassword, String))
 			Else
 				Return ""
 			End If

@@ -116,8 +116,8 @@ Partial Public Class frmSMSReciever
                     strSmscBalance = oSMSC.QueryBalance()
                     ' This first reading is the baseline that SendSMS compares against after each
                     ' gateway send, so it has to be taken before any message goes out. A
-                    ' non-numeric reply throws into the outer handler, which skips the control
-                    ' update below.
+                    ' non-numeric reply throws into the outer handler, which closes the connection
+                    ' again.
                     intSmscOldBalance = strSmscBalance
                     lvwAppMessages.Items.Insert(0, Date.Now).SubItems.Add(LocRM.GetString("strClickatellCredLeft") & strSmscBalance)
                     ' A failed ping is only logged. It does not stop the gateway connection from
@@ -192,9 +192,10 @@ Partial Public Class frmSMSReciever
                 lvwAppMessages.Items.Insert(0, Date.Now).SubItems.Add(LocRM.GetString("strConn2FailedToOpen"))
             End If
         Catch
-            ' An exception skips the control update above, so the buttons keep whatever state the
-            ' failing case left.
+            ' An exception skips the control update above, so what the failing case opened or
+            ' started is closed again and the settings unlocked, as on a disconnect.
             ErrorLogger("frmSMSReceiver_Phone2Connect", Err())
+            Phone2Disconnect()
         End Try
         ' The progress bar is hidden on every path, including after an error.
         ProgressBar1.Value = 100
