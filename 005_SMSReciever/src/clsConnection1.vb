@@ -144,9 +144,8 @@ Public Class clsConnection1
         Try
             MyReg = MyReg.OpenSubKey("Software\PriroRio\SchoolSMS\Connection1")
             Pname = MyReg.GetValue("Connection1WorkAs")
-            ' A missing value compares as zero and comes back as Receiver. ReceiverSender is
-            ' returned only when the subkey is absent or the read throws.
-            If Pname >= 0 Then
+            ' A missing value gives the default, ReceiverSender, as a missing subkey does.
+            If Not Pname Is Nothing AndAlso Pname >= 0 Then
                 Return CType(Pname, SMSConnWorkAs)
             Else
                 Return MyDefault

@@ -242,9 +242,9 @@ Public Class clsConnection2
 		Try
 			RegKey = RegKey.OpenSubKey("Software\PriroRio\SchoolSMS\Connection2")
 			Dim objConnectionMode As Object = RegKey.GetValue("Connection")
-			' Only negative values are replaced by SMSC; any other integer is cast to the enum as
+			' Missing or negative values are replaced by SMSC; any other integer is cast to the enum as
 			' is. A missing key also gives SMSC through the Catch.
-			If objConnectionMode >= 0 Then
+			If Not objConnectionMode Is Nothing AndAlso objConnectionMode >= 0 Then
 				Return CType(objConnectionMode, SMSConnectionMode)
 			Else
 				Return SMSConnectionMode.SMSC
@@ -274,7 +274,7 @@ Public Class clsConnection2
 			RegKey = RegKey.OpenSubKey("Software\PriroRio\SchoolSMS\Connection2")
 			Dim objConnectionWorkAs As Object = RegKey.GetValue("Connection2WorkAs")
 			' Same rule as the connection mode, with SenderSMSCClickatell as the fallback.
-			If objConnectionWorkAs >= 0 Then
+			If Not objConnectionWorkAs Is Nothing AndAlso objConnectionWorkAs >= 0 Then
 				Return CType(objConnectionWorkAs, SMSConnWorkAs)
 			Else
 				Return SMSConnWorkAs.SenderSMSCClickatell

@@ -196,13 +196,19 @@ Public Class DataToolsTests
             opt.txtCurrency.Text = "GBP" : opt.nudCreditCost.Value = 0.25D : opt.txtTitleMain.Text = "Ours"
             opt.btnSave.PerformClick()
             opt.Close()
+            For Each n As Integer In {1, 2}
+                Registry.LocalMachine.OpenSubKey(Key & "\Connection" & n, True).DeleteValue("Connection" & n & "WorkAs", False)
+            Next
+            Registry.LocalMachine.OpenSubKey(Key & "\Connection2", True).DeleteValue("Connection", False)
 
             Dim sms As New clsSMS
             Assert.Equal({"True", "+44", "30000"}, {CStr(sms.ReadSmsPhoneMemory), sms.InternationalPhoneCode, CStr(sms.InternetTimerCheck)})
             Dim c1 As New clsConnection1
             Assert.Equal({True, False}, {c1.AutoConnect, c1.Phone_AutoDeleteMsg})
             Assert.Equal({20, 7000, 9000, 90000}, {c1.Phone_ConnWaitTime, c1.Phone_TimerCheck, c1.Phone_ParkingTimer, c1.MailTimerCheck})
+            Assert.Equal(clsConnection1.SMSConnWorkAs.ReceiverSender, c1.ConnWorkAs)
             Dim c2 As New clsConnection2
+            Assert.Equal({clsConnection2.SMSConnWorkAs.SenderSMSCClickatell, clsConnection2.SMSConnectionMode.SMSC}, {c2.ConnWorkAs, c2.ConnectionMode})
             Assert.Equal({"True", "False", "15", "8"}, {CStr(c2.AutoConnect), CStr(c2.Phone_AutoDeleteMsg), CStr(c2.Phone_ConnWaitTime), CStr(c2.Phone_TimerCheck)})
             Dim credits As New frmCredits
             credits.Show()
