@@ -207,7 +207,7 @@ Partial Public Class frmDataImportExport
             While Reader.Read
 
                 ' Create a file to hold the output
-                outFile = New IO.FileStream(strAppDataDir + "\Backup\ReportsLogo.bmp", IO.FileMode.OpenOrCreate, IO.FileAccess.Write)
+                outFile = New IO.FileStream(strAppDataDir + "\Backup\ReportsLogo.bmp", IO.FileMode.Create, IO.FileAccess.Write)
                 outWriter = New IO.BinaryWriter(outFile)
                 ' Reset the starting byte
                 startIndex = 0
