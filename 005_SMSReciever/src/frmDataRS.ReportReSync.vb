@@ -234,6 +234,11 @@ Partial Public Class frmDataRS
         Catch
             ErrorLogger("frmDataRS_btnReSync_Click_aExtData.Fill", Err)
         End Try
+        If aExtData.Tables.Count = 0 Then
+            sqlConn.Close()
+            cnnExtData.Close()
+            Exit Sub
+        End If
 
 
         'Prikazi ProgresBar

@@ -319,6 +319,12 @@ Public Class DataWindowsTests
         rs.btnReSync.PerformClick()
         Assert.Equal("MARKS,5, 4;DAYS,Mon", Rows("SELECT SMSRecieve,SMSSend FROM tblSMSRS"))
         Assert.Equal(2, rs.lvwSMSRS.Items.Count)
+        key.SetValue("ExtRSConnectionString", "SELECT Nothing FROM tblNothing")
+        rs.Close()
+        rs = New frmDataRS
+        rs.Show()
+        rs.btnReSync.PerformClick()
+        Assert.Equal("MARKS,5, 4;DAYS,Mon", Rows("SELECT SMSRecieve,SMSSend FROM tblSMSRS"))
         rs.Close()
         Registry.LocalMachine.DeleteSubKeyTree(Root & "Database\Import")
     End Sub
