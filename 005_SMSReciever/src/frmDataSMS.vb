@@ -277,9 +277,9 @@ Public Class frmDataSMS
 						' dd.MM.yyyy form.
 						strQuery = strQuery & " MessageDateTime LIKE '" & Format(Today, "dd.MM.yyyy") & "%'"
 					Case 2 'This month
-						' Month is written without a leading zero. For month 3 the pattern
-						' holds "3." followed by the year, which a stored "03." also contains.
-						strQuery = strQuery & " MessageDateTime LIKE '%" & Month(Today) & "." & Year(Today) & "%'"
+						' The month is matched with its leading zero and the dot before it,
+						' so month 1 does not also match a stored "11.".
+						strQuery = strQuery & " MessageDateTime LIKE '%." & Format(Today, "MM.yyyy") & "%'"
 					Case 3 'This year
 						strQuery = strQuery & " MessageDateTime LIKE '%." & Year(Today) & "%'"
 					Case 4 'Date range...
@@ -399,7 +399,7 @@ Public Class frmDataSMS
 					' Crystal formulas use * as the wildcard where Jet SQL uses %.
 					strSelFormula = strSelFormula & " {tblSMSdata.MessageDateTime} LIKE '" & Format(Today, "dd.MM.yyyy") & "*'"
 				Case 2
-					strSelFormula = strSelFormula & " {tblSMSdata.MessageDateTime} LIKE '*" & Month(Today) & "." & Year(Today) & "*'"
+					strSelFormula = strSelFormula & " {tblSMSdata.MessageDateTime} LIKE '*." & Format(Today, "MM.yyyy") & "*'"
 				Case 3
 					strSelFormula = strSelFormula & " {tblSMSdata.MessageDateTime} LIKE '*." & Year(Today) & "*'"
 				Case 4
@@ -547,7 +547,7 @@ Public Class frmDataSMS
 				Case 1
 					strSelFormula = strSelFormula & " {tblSMSdata.MessageDateTime} LIKE '" & Format(Today, "dd.MM.yyyy") & "*'"
 				Case 2
-					strSelFormula = strSelFormula & " {tblSMSdata.MessageDateTime} LIKE '*" & Month(Today) & "." & Year(Today) & "*'"
+					strSelFormula = strSelFormula & " {tblSMSdata.MessageDateTime} LIKE '*." & Format(Today, "MM.yyyy") & "*'"
 				Case 3
 					strSelFormula = strSelFormula & " {tblSMSdata.MessageDateTime} LIKE '*." & Year(Today) & "*'"
 				Case 4
