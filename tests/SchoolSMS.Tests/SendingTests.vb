@@ -217,7 +217,6 @@ Public Class SendingTests
             Connect2(frm, 2)
             Assert.False(frm.tInetConn.Enabled Or frm.btnDisconnect2.Enabled)
             Assert.True(frm.btnConnect2.Enabled)
-            IO.File.WriteAllText(Folder("Gateway", "balance.txt"), "100")
 
             Connect2(frm, 3)
             Assert.Equal(Text("strOpenedConn2"), Last(frm))
